@@ -30,10 +30,10 @@ Partial Public Class frmMain
         dpelementProductcode = txtTypeInfo.Text & txtCodeDisplay.Text
         ' The flag is set when the combined product code ends in GE or GE1, with or without a
         ' leading slash. Any other ending leaves it at 0.
-        If Right$(dpelementProductcode, 3) = "GE1" Then dpelementGegenlager = 1
-        If Right$(dpelementProductcode, 2) = "GE" Then dpelementGegenlager = 1
-        If Right$(dpelementProductcode, 3) = "/GE" Then dpelementGegenlager = 1
-        If Right$(dpelementProductcode, 4) = "/GE1" Then dpelementGegenlager = 1
+        If Microsoft.VisualBasic.Right(dpelementProductcode, 3) = "GE1" Then dpelementGegenlager = 1
+        If Microsoft.VisualBasic.Right(dpelementProductcode, 2) = "GE" Then dpelementGegenlager = 1
+        If Microsoft.VisualBasic.Right(dpelementProductcode, 3) = "/GE" Then dpelementGegenlager = 1
+        If Microsoft.VisualBasic.Right(dpelementProductcode, 4) = "/GE1" Then dpelementGegenlager = 1
 
 
         MediumMedium = Combo1.SelectedIndex

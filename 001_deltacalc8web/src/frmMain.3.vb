@@ -6,7 +6,7 @@ Partial Public Class frmMain
 	Inherits System.Windows.Forms.Form
 #Region "Windows Form Designer generated code "
 	Public WithEvents Command7 As System.Windows.Forms.Button
-	Private WithEvents tmrCheckTime As System.Windows.Forms.Timer
+	Private WithEvents tmrCheckTime As New System.Windows.Forms.Timer()
 	''' <summary>
 	''' Created on first access; every later call returns the same form instance.
 	''' </summary>

@@ -2,7 +2,6 @@ Partial Class frmMain
     Inherits System.Windows.Forms.Form
 #Region "Windows Form Designer generated code "
     Private IConn As New mlwebcrawl.GetResults()
-    Private tmrCheckTime As New System.Windows.Forms.Timer()
     Private vrmBackColor As System.Drawing.Color = Nothing
     <System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
         MyBase.New()
