@@ -298,6 +298,36 @@ errHandler:
 		On Error GoTo 0
 	End Sub
 
+	''' <summary>
+	''' Raises the run-time error whose number stands in txtErrorNum (11, division by zero, when it
+	''' holds none), so the error dialog can be tried under the program's error trap.
+	''' </summary>
+	Private Sub cmdGenErr_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGenErr.Click
+		If vrgUseErrHandle = True Then On Error GoTo errHandler
+
+		If Val(txtErrorNum.Text) > 0 Then
+			Err.Raise(CInt(Val(txtErrorNum.Text)))
+		Else
+			Err.Raise(11)
+		End If
+
+		On Error GoTo 0
+		Exit Sub
+errHandler:
+		Select Case fngErrHandler(cnmMod, "cmdGenErr_Click")
+			Case 1
+				Err.Clear()
+				Resume
+			Case 2
+				Resume Next
+			Case 3
+				Err.Clear()
+				On Error GoTo 0
+				Exit Sub
+		End Select
+		On Error GoTo 0
+	End Sub
+
 	Public Sub mnuEnglish_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuEnglish.Click
 		If vrgUseErrHandle = True Then On Error GoTo errHandler
 

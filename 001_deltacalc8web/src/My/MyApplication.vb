@@ -17,6 +17,9 @@ Namespace My
 
 		Protected Overrides Sub OnCreateMainForm()
 			vrgUseErrHandle = True
+			' The designer sets the texts of the value boxes before frmMain_Load has built the control
+			' arrays; vrgInit keeps their TextChanged checks off until the load clears it.
+			vrgInit = True
 			Me.MainForm = Global.deltacalc8web.frmMain.DefInstance
 		End Sub
 
