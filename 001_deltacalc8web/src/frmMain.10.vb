@@ -473,7 +473,8 @@ L0:
         End If
         If vrgFileSys.FileExists(vrgJPGFile) Then
             ' Image.FromFile keeps the file open while the image is in use.
-            imgDrawing.Image = Drawing.Image.FromFile(vrgJPGFile)
+            ' The picture is opened by native code, which knows no "\" outside Windows.
+            imgDrawing.Image = Drawing.Image.FromFile(vrgJPGFile.Replace("\"c, IO.Path.DirectorySeparatorChar))
             cmdJPGShow.Visible = True
             lblDrawings.Visible = True
         Else

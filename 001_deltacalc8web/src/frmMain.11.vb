@@ -765,7 +765,7 @@ perr:
             ' From here on, the manual property fields are disabled and the lookup inputs are
             ' enabled.
             Combo1.Enabled = False
-            Combo1.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+            Combo1.BackColor = System.Drawing.SystemColors.Window
             ' set display to "disabled"
             Label1.Enabled = False
             Label2.Enabled = False
@@ -775,31 +775,31 @@ perr:
             Label6.Enabled = False
             Label7.Enabled = False
             Text1.Enabled = False
-            Text1.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            Text1.BackColor = System.Drawing.SystemColors.Control
             Text2.Enabled = False
-            Text2.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            Text2.BackColor = System.Drawing.SystemColors.Control
             Text3.Enabled = False
-            Text3.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            Text3.BackColor = System.Drawing.SystemColors.Control
             Text4.Enabled = False
-            Text4.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            Text4.BackColor = System.Drawing.SystemColors.Control
             Text5.Enabled = False
-            Text5.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            Text5.BackColor = System.Drawing.SystemColors.Control
             Text6.Enabled = False
-            Text6.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            Text6.BackColor = System.Drawing.SystemColors.Control
             Text7.Enabled = False
-            Text7.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            Text7.BackColor = System.Drawing.SystemColors.Control
             Label30.Enabled = False
             Text13.Enabled = False
-            Text13.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            Text13.BackColor = System.Drawing.SystemColors.Control
             Label31.Enabled = False
             Text14.Enabled = False
-            Text14.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            Text14.BackColor = System.Drawing.SystemColors.Control
             Label50.Enabled = False
             Label53.Enabled = False
             Text29.Enabled = False
             Text30.Enabled = False
-            Text29.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-            Text30.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            Text29.BackColor = System.Drawing.SystemColors.Control
+            Text30.BackColor = System.Drawing.SystemColors.Control
 
             ' The pressure and temperature entries for the lookup stay usable in this mode,
             ' together with their labels and cmbMedium.

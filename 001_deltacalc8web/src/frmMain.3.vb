@@ -31,11 +31,11 @@ Partial Public Class frmMain
             ' &H80000005 and &H8000000F are OLE system colour indices for the window background
             ' and the button face. They make enabled fields look editable and disabled ones greyed
             ' out, following the Windows theme.
-            Text19.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+            Text19.BackColor = System.Drawing.SystemColors.Window
             Text20.Enabled = True
-            Text20.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+            Text20.BackColor = System.Drawing.SystemColors.Window
             Text21.Enabled = True
-            Text21.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+            Text21.BackColor = System.Drawing.SystemColors.Window
             Label36.Enabled = True
             Label37.Enabled = True
             Label38.Enabled = True
@@ -46,11 +46,11 @@ Partial Public Class frmMain
         ' The indeterminate state matches neither branch and leaves the fields as they are.
         If Check1.CheckState = System.Windows.Forms.CheckState.Unchecked Then
             Text19.Enabled = False
-            Text19.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            Text19.BackColor = System.Drawing.SystemColors.Control
             Text20.Enabled = False
-            Text20.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            Text20.BackColor = System.Drawing.SystemColors.Control
             Text21.Enabled = False
-            Text21.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            Text21.BackColor = System.Drawing.SystemColors.Control
             Label36.Enabled = False
             Label37.Enabled = False
             Label38.Enabled = False
@@ -88,7 +88,7 @@ L0:
             Text22.Enabled = True
         End If
         If Check2.CheckState = System.Windows.Forms.CheckState.Checked Then
-            Text22.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+            Text22.BackColor = System.Drawing.SystemColors.Window
         End If
         If Check2.CheckState = System.Windows.Forms.CheckState.Checked Then
             Label58.Enabled = True
@@ -100,7 +100,7 @@ L0:
             Label58.Enabled = False
         End If
         If Check2.CheckState = System.Windows.Forms.CheckState.Unchecked Then
-            Text22.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            Text22.BackColor = System.Drawing.SystemColors.Control
         End If
 
         On Error GoTo 0
@@ -126,7 +126,7 @@ L0:
         If vrgUseErrHandle Then On Error GoTo L0
         If Check4.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text37.Enabled = True
-            Text37.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+            Text37.BackColor = System.Drawing.SystemColors.Window
             Label63.Enabled = True
             Option17.Enabled = True
             Option18.Enabled = True
@@ -134,7 +134,7 @@ L0:
         End If
         If Check4.CheckState = System.Windows.Forms.CheckState.Unchecked Then
             Text37.Enabled = False
-            Text37.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            Text37.BackColor = System.Drawing.SystemColors.Control
             Label63.Enabled = False
             Option17.Enabled = False
             Option18.Enabled = False
@@ -210,7 +210,7 @@ L0:
 		End If
 		
 		
-		For k = 0 To vrgNumOfCombos - 1
+		For k = 0 To vrgNumOfCombos
 			With vrgItems(k)
 				If Not (.ItemEdit) Then
 					txtCodeDisplay.Text = txtCodeDisplay.Text & .ItemCode(cmbConfField(k).SelectedIndex) & " "

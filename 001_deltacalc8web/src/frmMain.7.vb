@@ -467,7 +467,7 @@ errHandler:
 
 				Combo1.Enabled = True
 				' Color für Combo wiederherstellen
-				Combo1.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+				Combo1.BackColor = System.Drawing.SystemColors.Window
 				' With a medium chosen from the list, all manual property fields and the
 				' standard-state fields are disabled.
 				Label1.Enabled = False
@@ -479,31 +479,31 @@ errHandler:
 				Label7.Enabled = False
 				Text1.Enabled = False
 				' Color für Textfelder deaktivieren
-				Text1.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Text1.BackColor = System.Drawing.SystemColors.Control
 				Text2.Enabled = False
-				Text2.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Text2.BackColor = System.Drawing.SystemColors.Control
 				Text3.Enabled = False
-				Text3.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Text3.BackColor = System.Drawing.SystemColors.Control
 				Text4.Enabled = False
-				Text4.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Text4.BackColor = System.Drawing.SystemColors.Control
 				Text5.Enabled = False
-				Text5.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Text5.BackColor = System.Drawing.SystemColors.Control
 				Text6.Enabled = False
-				Text6.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Text6.BackColor = System.Drawing.SystemColors.Control
 				Text7.Enabled = False
-				Text7.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Text7.BackColor = System.Drawing.SystemColors.Control
 				Label30.Enabled = False
 				Text13.Enabled = False
-				Text13.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Text13.BackColor = System.Drawing.SystemColors.Control
 				Label31.Enabled = False
 				Text14.Enabled = False
-				Text14.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Text14.BackColor = System.Drawing.SystemColors.Control
 				Label50.Enabled = False       'm
 				Label53.Enabled = False       'm
 				Text29.Enabled = False        'm
 				Text30.Enabled = False        'm
-				Text29.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-				Text30.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Text29.BackColor = System.Drawing.SystemColors.Control
+				Text30.BackColor = System.Drawing.SystemColors.Control
 				txtStandardCalcPress.Enabled = False ' 21.02.2010 Normzustand
 				txtStandardCalcTemp.Enabled = False : Label65.Enabled = False : Label66.Enabled = False : Label67.Enabled = False : Label69.Enabled = False
 				Label71.Enabled = False
@@ -648,7 +648,7 @@ errHandler:
 
 				Combo1.Enabled = False
 				' Color für Combo deaktivieren
-				Combo1.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Combo1.BackColor = System.Drawing.SystemColors.Control
 				' For this mode only Text1, Text2, Text7, Text13 and Text29 take input. Every
 				' other field is disabled and greyed.
 				Label1.Enabled = True
@@ -660,39 +660,39 @@ errHandler:
 				Label7.Enabled = False
 				Text1.Enabled = True
 				' Color für Textfeld wieder aktivieren
-				Text1.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+				Text1.BackColor = System.Drawing.SystemColors.Window
 				Text2.Enabled = True
 				' Color für Textfeld wieder aktivieren
-				Text2.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+				Text2.BackColor = System.Drawing.SystemColors.Window
 				Text3.Enabled = False
 				' Color für Textfeld deaktivieren
-				Text3.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Text3.BackColor = System.Drawing.SystemColors.Control
 				Text4.Enabled = False
 				' Color für Textfeld deaktivieren
-				Text4.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Text4.BackColor = System.Drawing.SystemColors.Control
 				Text5.Enabled = False
 				' Color für Textfeld deaktivieren
-				Text5.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Text5.BackColor = System.Drawing.SystemColors.Control
 				Text6.Enabled = False
 				' Color für Textfeld deaktivieren
-				Text6.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Text6.BackColor = System.Drawing.SystemColors.Control
 				Text7.Enabled = True
 				' Color für Textfeld wieder aktivieren
-				Text7.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+				Text7.BackColor = System.Drawing.SystemColors.Window
 				Label30.Enabled = True
 				Text13.Enabled = True
 				' Color für Textfeld wieder aktivieren
-				Text13.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+				Text13.BackColor = System.Drawing.SystemColors.Window
 				Label31.Enabled = False
 				Text14.Enabled = False
 				' Color für Textfeld deaktivieren
-				Text14.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Text14.BackColor = System.Drawing.SystemColors.Control
 				Label50.Enabled = True       'm
 				Label53.Enabled = False       'm
 				Text29.Enabled = True        'm
 				Text30.Enabled = False        'm
-				Text29.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
-				Text30.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+				Text29.BackColor = System.Drawing.SystemColors.Window
+				Text30.BackColor = System.Drawing.SystemColors.Control
 				txtStandardCalcPress.Enabled = False : txtStandardCalcTemp.Enabled = False  ' 21.02.2010 Zustandsfelder
 				Label65.Enabled = False : Label66.Enabled = False : Label67.Enabled = False : Label69.Enabled = False
 				Label71.Enabled = False

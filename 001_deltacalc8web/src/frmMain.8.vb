@@ -16,7 +16,7 @@ Partial Public Class frmMain
                 ' &H8000000F is the OLE system colour for button face, used as the greyed look of
                 ' a disabled input. &H80000005 below is the system window background for an active
                 ' input.
-                Combo1.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Combo1.BackColor = System.Drawing.SystemColors.Control
                 Label1.Enabled = False
                 Label2.Enabled = False
                 Label3.Enabled = False
@@ -25,31 +25,31 @@ Partial Public Class frmMain
                 Label6.Enabled = True
                 Label7.Enabled = True
                 Text1.Enabled = False
-                Text1.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Text1.BackColor = System.Drawing.SystemColors.Control
                 Text2.Enabled = False
-                Text2.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Text2.BackColor = System.Drawing.SystemColors.Control
                 Text3.Enabled = True
-                Text3.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+                Text3.BackColor = System.Drawing.SystemColors.Window
                 Text4.Enabled = True
-                Text4.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+                Text4.BackColor = System.Drawing.SystemColors.Window
                 Text5.Enabled = True
-                Text5.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+                Text5.BackColor = System.Drawing.SystemColors.Window
                 Text6.Enabled = True
-                Text6.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+                Text6.BackColor = System.Drawing.SystemColors.Window
                 Text7.Enabled = False
-                Text7.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Text7.BackColor = System.Drawing.SystemColors.Control
                 Label30.Enabled = False
                 Text13.Enabled = False
-                Text13.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Text13.BackColor = System.Drawing.SystemColors.Control
                 Label31.Enabled = True
                 Text14.Enabled = True
-                Text14.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+                Text14.BackColor = System.Drawing.SystemColors.Window
                 Label50.Enabled = False
                 Label53.Enabled = True
                 Text29.Enabled = False
                 Text30.Enabled = True
-                Text29.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-                Text30.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+                Text29.BackColor = System.Drawing.SystemColors.Control
+                Text30.BackColor = System.Drawing.SystemColors.Window
                 txtStandardCalcPress.Enabled = False
                 txtStandardCalcTemp.Enabled = False
                 Label65.Enabled = False
@@ -89,7 +89,7 @@ ERROR_HANDLER:
                 ' "str1326".
                 Label1.Text = My.Resources.ResourceManager.GetString("str" & CStr(vrgLangOffset + 1326))
                 Combo1.Enabled = False
-                Combo1.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Combo1.BackColor = System.Drawing.SystemColors.Control
                 Label1.Enabled = True
                 Label2.Enabled = True
                 Label3.Enabled = True
@@ -98,31 +98,31 @@ ERROR_HANDLER:
                 Label6.Enabled = False
                 Label7.Enabled = False
                 Text1.Enabled = True
-                Text1.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+                Text1.BackColor = System.Drawing.SystemColors.Window
                 Text2.Enabled = False
-                Text2.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Text2.BackColor = System.Drawing.SystemColors.Control
                 Text3.Enabled = False
-                Text3.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Text3.BackColor = System.Drawing.SystemColors.Control
                 Text4.Enabled = False
-                Text4.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Text4.BackColor = System.Drawing.SystemColors.Control
                 Text5.Enabled = False
-                Text5.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Text5.BackColor = System.Drawing.SystemColors.Control
                 Text6.Enabled = False
-                Text6.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Text6.BackColor = System.Drawing.SystemColors.Control
                 Text7.Enabled = True
-                Text7.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+                Text7.BackColor = System.Drawing.SystemColors.Window
                 Label30.Enabled = True
                 Text13.Enabled = True
-                Text13.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+                Text13.BackColor = System.Drawing.SystemColors.Window
                 Label31.Enabled = False
                 Text14.Enabled = False
-                Text14.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Text14.BackColor = System.Drawing.SystemColors.Control
                 Label50.Enabled = True
                 Label53.Enabled = False
                 Text29.Enabled = False
                 Text30.Enabled = False
-                Text29.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-                Text30.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                Text29.BackColor = System.Drawing.SystemColors.Control
+                Text30.BackColor = System.Drawing.SystemColors.Control
                 txtStandardCalcPress.Enabled = False
                 txtStandardCalcTemp.Enabled = False
                 Label65.Enabled = False
@@ -155,9 +155,9 @@ ERROR_HANDLER:
         ' changed together.
         If eventSender.Checked Then
             Text8.Enabled = True
-            Text8.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+            Text8.BackColor = System.Drawing.SystemColors.Window
             Text9.Enabled = True
-            Text9.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+            Text9.BackColor = System.Drawing.SystemColors.Window
             Combo3.Enabled = False
             Combo4.Enabled = False
             Label19.Enabled = True
@@ -191,9 +191,9 @@ ERROR_HANDLER:
         If vrgUseErrHandle = True Then On Error GoTo ERROR_HANDLER
         If eventSender.Checked Then
             Text8.Enabled = False
-            Text8.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            Text8.BackColor = System.Drawing.SystemColors.Control
             Text9.Enabled = False
-            Text9.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            Text9.BackColor = System.Drawing.SystemColors.Control
             Combo3.Enabled = True
             Combo4.Enabled = True
             Label19.Enabled = False

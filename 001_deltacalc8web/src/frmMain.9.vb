@@ -55,8 +55,9 @@ Partial Public Class frmMain
         Option4.Checked = MediumOption4
         Option19.Checked = MediumOption5
 
-        ' Indices below 2 are never selected; the clamp also writes 2 back into DetermineMedium.
-        If DetermineMedium < 2 Then DetermineMedium = 2
+        ' Index 0 is the heading "[gases 20°C]"; the clamp to the first medium (1, air, as
+        ' ResetOberflaeche selects it) also writes back into DetermineMedium.
+        If DetermineMedium < 1 Then DetermineMedium = 1
 
         cmbMedium.SelectedIndex = DetermineMedium
 
@@ -162,7 +163,7 @@ Partial Public Class frmMain
         Check4.CheckState = flowdataSolver
         Option17.Checked = flowdataOption1
         Option18.Checked = flowdataOption2
-        Text37.Text = Str(flowdataDp)
+        Text37.Text = Str(flowdataDp * 10)
 
         Text12.Text = AdressNotesBemerkungen
         Text23.Text = AdressNotesFirma1
@@ -244,6 +245,7 @@ Partial Public Class frmMain
             cmbConfField_SelectedIndexChanged(0)
 
         End If
+        vrgInit = False
 
 
         Exit Sub

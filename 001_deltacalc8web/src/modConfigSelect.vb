@@ -96,12 +96,14 @@ Module modConfigSelect
 	Public vrgConfTB As DAO.Recordset
 	Public vrgHelpTB As DAO.Recordset 'ConfigHelp table With additional info to Constant table
 	
-	Public vrgNumOfCombos As Short
+	Public vrgNumOfCombos As Short = -1 ' Slot of the last dropdown shown; -1 while none is.
 	Public vrgActualCombo As Short
 	Public vrgCombosVisible As Short
-	Public vrgCheckLimits As Short
+	' Nothing else sets these two: the value boxes use their field's decimals, sign and limits, and an
+	' out-of-range value is reported and replaced by the limit.
+	Public vrgCheckLimits As Short = 1
 	Public vrgLimitIndex As Short
-	Public vrgInpCheckType As Short
+	Public vrgInpCheckType As Short = cngInpCorrectCheck
 	Public vrgSensorType As String
 	Public vrgPDFFile As String
 	Public vrgJPGFile As String
@@ -249,6 +251,9 @@ Err_Handler:
         vrgActualCombo = 0
         vrlItemLimit = (vrlConfTemp.Fields.Count - 3)
         For vrlField = 2 To vrlItemLimit
+            ' Each field starts from a cleared item whose code and text arrays exist.
+            vrgItems(vrgActualCombo) = New typItemData
+            vrgItems(vrgActualCombo).Initialize()
             vrlFieldName = ""
             subgMoveFirst()
             subgMoveNext()

@@ -108,6 +108,7 @@ Module modGlobal
 	Public CalcDichte As Double
 	Public CalcNormdichte As Double
 	Public CalcViskositaet As Double
+	Public CalcIsentropenkoeffizient As Double
 	Public CalcdpQausl As Double
 	Public CalcNormDichtePressUsed As Double = 101.325
 	Public CalcNormDichteTempUsed As Double
@@ -152,7 +153,8 @@ Module modGlobal
 	'*******************************************************************************
 	'* Opening files and addresses
 	'*******************************************************************************
-	Public Declare Function ShellExecute Lib "shell32" Alias "ShellExecuteA" (ByVal hwnd As Integer, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
+	' lpParameters and lpDirectory may be vbNullString: as plain strings Mono passes Nothing as NULL (a ByVal String is otherwise passed by reference and Mono fails on Nothing).
+	Public Declare Function ShellExecute Lib "shell32" Alias "ShellExecuteA" (ByVal hwnd As Integer, ByVal lpOperation As String, ByVal lpFile As String, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpParameters As String, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
 	Public Const SW_SHOWNORMAL As Integer = 1
 
 	Public DAODBEngine_definst As New DAO.DBEngine

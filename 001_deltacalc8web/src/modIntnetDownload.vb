@@ -42,7 +42,8 @@ Module modIntnetDownload
 	' The following is for the urlmon.dll URLDownloadToFile  function:
 	Private Declare Function URLDownloadToFile Lib "urlmon" Alias "URLDownloadToFileA" (ByVal pCaller As Integer, ByVal szURL As String, ByVal szFileName As String, ByVal dwReserved As Integer, ByVal lpfnCB As Integer) As Integer
 	
-	Private Declare Function InternetOpen Lib "wininet" Alias "InternetOpenA" (ByVal sAgent As String, ByVal lAccessType As Integer, ByVal sProxyName As String, ByVal sProxyBypass As String, ByVal lFlags As Integer) As Integer
+	' sProxyName and sProxyBypass get vbNullString: as plain strings Mono passes Nothing as NULL (a ByVal String is otherwise passed by reference and Mono fails on Nothing).
+	Private Declare Function InternetOpen Lib "wininet" Alias "InternetOpenA" (ByVal sAgent As String, ByVal lAccessType As Integer, <MarshalAs(UnmanagedType.LPStr)> ByVal sProxyName As String, <MarshalAs(UnmanagedType.LPStr)> ByVal sProxyBypass As String, ByVal lFlags As Integer) As Integer
 	Private Declare Function InternetCloseHandle Lib "wininet" (ByVal hInet As Integer) As Short
 	
 	'-----------------------------------------------------------------

@@ -3,6 +3,9 @@ Option Explicit On
 
 Module modUIHandling
     Private Const cnmMod As String = "modUIHandling"
+    ' The resource number each tooltip held at the first LoadResstrings, which replaces it with its
+    ' text; a language switch reads the number from here.
+    Private mapToolTipRes As New Dictionary(Of System.Windows.Forms.Control, Integer)
 
     ''' <summary>
     ''' reload all resource names to control in given form
@@ -38,14 +41,13 @@ Module modUIHandling
         For Each ctl In tempList
             ctlName = TypeName(ctl)
             'Change tooltips to that control contains
+            ' A tooltip that holds a resource number (on any control) is remembered by its number,
+            ' since the call replaces the number with the translated text.
+            If Not mapToolTipRes.ContainsKey(ctl) AndAlso Val(frmMain.m_DefInstance.ToolTip1.GetToolTip(ctl)) Then mapToolTipRes(ctl) = Val(frmMain.m_DefInstance.ToolTip1.GetToolTip(ctl))
+            If mapToolTipRes.ContainsKey(ctl) Then frmMain.m_DefInstance.ToolTip1.SetToolTip(ctl, My.Resources.ResourceManager.GetString("str" & (vrgLangOffset + mapToolTipRes(ctl))))
             Select Case ctlName
-                Case "TextBox"
-                    ' The tooltip's current text is read as the resource number, so it must start
-                    ' with that number when this runs. The call then replaces it with the
-                    ' translated text, so the tooltip no longer holds the number afterwards.
-                    frmMain.m_DefInstance.ToolTip1.SetToolTip(ctl, My.Resources.ResourceManager.GetString("str" & (vrgLangOffset + Val(frmMain.m_DefInstance.ToolTip1.GetToolTip(ctl)))))
-                Case "ComboBox"
-                    frmMain.m_DefInstance.ToolTip1.SetToolTip(ctl, My.Resources.ResourceManager.GetString("str" & (vrgLangOffset + Val(frmMain.m_DefInstance.ToolTip1.GetToolTip(ctl)))))
+                Case "TextBox", "ComboBox"
+                    ' Their tooltips are handled above.
                 Case "Label"
                     ' Labels get the font saved before the loop, so a change made while other
                     ' controls are processed does not carry over to them.
@@ -341,6 +343,10 @@ fngErrHandle:
         ' vrgInit is cleared only when every step succeeds. The abort path of the handler exits
         ' without changing it.
         vrgInit = False
+        ' Combo2's handler skipped the refill and reset above (vrgInit), so the element type's
+        ' fields and Label29 kept the old language; choosing the reset type again renews them.
+        frmMain.DefInstance.Combo2.SelectedIndex = -1
+        frmMain.DefInstance.Combo2.SelectedIndex = 0
         On Error GoTo 0
         Exit Sub
 

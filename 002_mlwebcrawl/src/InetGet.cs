@@ -38,6 +38,9 @@ namespace mlwebcrawl{
     				theHttpResponse = theHttpRequest.GetResponse();
     				inStream = new System.IO.StreamReader(theHttpResponse.GetResponseStream());
     				lastRetrieved = inStream.ReadToEnd();
+    				// Closing frees the connection; under Mono an open response holds one of the two per
+    				// server, so the third lookup of doDetermine waited for the timeout.
+    				theHttpResponse.Close();
 				}else{
 					lastRetrieved = ERROR_INFO;
 				}

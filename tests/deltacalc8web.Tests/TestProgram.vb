@@ -18,6 +18,8 @@ Friend Module TestProgram
             GetType(Global.deltacalc8web.My.MyApplication).GetMethod("OnCreateMainForm", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(app, Nothing)
             TrapSetByStart = vrgUseErrHandle
             vrgUseErrHandle = False
+            ' The test host's own arguments would be taken for a file to open (frmMain_Load).
+            GetType(ApplicationServices.ConsoleApplicationBase).GetProperty("InternalCommandLine", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(Global.deltacalc8web.My.MyProject.Application, New ObjectModel.ReadOnlyCollection(Of String)({}))
             frmMain.DefInstance.Show()
             Application.DoEvents()
         End If
