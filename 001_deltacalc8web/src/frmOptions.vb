@@ -9,17 +9,22 @@ Friend Class frmOptions
 
 	Private Const cnmMod As String = "frmOptions"
 
+	' The language the texts were last loaded in; the same instance is shown again after a change.
+	Private vrmLangOffset As Integer = -1
+
 	Private Sub frmOptions_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+		If vrmLangOffset = vrgLangOffset Then Exit Sub
+		vrmLangOffset = vrgLangOffset
 		Call LoadResstrings(Me)
 	End Sub
 
-	' The form is shown again and again as the same instance, so the stored values are filled in
-	' each time it becomes visible.
+	' The same instance is shown each time, so texts and stored values are filled in whenever it
+	' becomes visible.
 	Private Sub frmOptions_VisibleChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.VisibleChanged
-		If Me.Visible Then
-			txtUserName.Text = UserName
-			txtRegistrierung.Text = UserRegistrierung
-		End If
+		If Not Me.Visible Then Exit Sub
+		frmOptions_Load(Me, EventArgs.Empty)
+		txtUserName.Text = UserName
+		txtRegistrierung.Text = UserRegistrierung
 	End Sub
 
 	Private Sub cmdOK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOK.Click

@@ -26,6 +26,8 @@ Public Class DclFileTests
             If Not f.IsLiteral AndAlso f.Name <> "MediumMediumDetermined" AndAlso (f.Name.StartsWith("Medium") OrElse f.Name.StartsWith("dpelement") OrElse f.Name.StartsWith("flowdata") OrElse f.Name.StartsWith("AdressNotes")) Then d(f.Name) = f.GetValue(Nothing)
         Next
         d("CalcNormDichteTempUsed") = CalcNormDichteTempUsed
+        d("CalcNormDichtePressUsed") = CalcNormDichtePressUsed
+        d("DetermineMedium") = DetermineMedium
         Return d
     End Function
 
@@ -42,6 +44,7 @@ Public Class DclFileTests
         form.Combo1.SelectedIndex = 8
         form.Combo2.SelectedIndex = elementType
         form.txtStandardCalcTemp.Text = "15"
+        form.txtStandardCalcPress.Text = "100"
         form.Text10.Text = "61,2"
         form.Text8.Text = "102,3"
         form.Text9.Text = "3,6"

@@ -12,6 +12,26 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub RegistrationRefusesEmptyAndWrongCode()
+        Dim form = TestProgram.MainForm()
+        Dim savedName = UserName, savedCode = UserRegistrierung
+        Try
+            UserName = "Test User"
+            For Each code In {"", "0000-0000", "wrong"}
+                UserRegistrierung = code
+                checkelvivel()
+                Assert.False(CheckRegister)
+                Assert.NotEqual(CheckString, UserRegistrierung)
+                Assert.Equal("DEMOVERSION", form.Text)
+                Assert.False(form.Option19.Enabled)
+            Next
+        Finally
+            UserName = savedName : UserRegistrierung = savedCode
+            checkelvivel()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub StrCheckTurnsDecimalCommaIntoPoint()
         Dim value As String = "101,325"
         str_check(value)
