@@ -47,14 +47,12 @@ Public Module StubServer
     End Sub
 
     ''' <summary>
-    ''' Starts listening at the port and answers on a background thread; Stop() the result to end.
-    ''' Mono's HttpListener matches a proxy request's host (www.wolframalpha.com, updates.example)
-    ''' against the prefix and answers 400 for a 127.0.0.1 prefix, so the prefix takes any host; Mono
-    ''' then listens on all interfaces, and the program reaches it as http://127.0.0.1:port.
+    ''' Starts listening on 127.0.0.1 at the port and answers on a background thread; Stop() the result
+    ''' to end. A plain TcpListener: each request arrives through the proxy setting with its full
+    ''' address in the request line and gets one answer, after which the connection is closed.
     ''' </summary>
-    Public Function Start(port As Integer, updatesFolder As String) As HttpListener
-        Dim listener As New HttpListener()
-        listener.Prefixes.Add("http://*:" & port & "/")
+    Public Function Start(port As Integer, updatesFolder As String) As Sockets.TcpListener
+        Dim listener As New Sockets.TcpListener(IPAddress.Loopback, port)
         listener.Start()
         Dim t As New Threading.Thread(Sub() Serve(listener, updatesFolder))
         t.IsBackground = True
@@ -62,24 +60,31 @@ Public Module StubServer
         Return listener
     End Function
 
-    Private Sub Serve(listener As HttpListener, folder As String)
-        Do While listener.IsListening
-            Dim ctx As HttpListenerContext
+    Private Sub Serve(listener As Sockets.TcpListener, folder As String)
+        Do
+            Dim client As Sockets.TcpClient
             Try
-                ctx = listener.GetContext()
+                client = listener.AcceptTcpClient()
             Catch ex As Exception
                 Exit Do
             End Try
             Try
-                Answer(ctx, folder)
+                Using client
+                    Dim stream As Sockets.NetworkStream = client.GetStream()
+                    Dim reader As New StreamReader(stream, Encoding.ASCII)
+                    Dim requestLine As String = If(reader.ReadLine(), "")
+                    Do While Not String.IsNullOrEmpty(reader.ReadLine())
+                    Loop
+                    Dim parts As String() = requestLine.Split(" "c)
+                    Answer(stream, If(parts.Length > 1, parts(1), ""), folder)
+                End Using
             Catch ex As Exception
                 Console.Error.WriteLine(ex.Message)
             End Try
         Loop
     End Sub
 
-    Private Sub Answer(ctx As HttpListenerContext, folder As String)
-        Dim url As String = ctx.Request.RawUrl
+    Private Sub Answer(stream As Stream, url As String, folder As String)
         Dim status As Integer = 200
         Dim body As String
         If url.Contains("/input/") Then
@@ -95,11 +100,12 @@ Public Module StubServer
         End If
         Console.WriteLine(status & " " & url)
         Dim bytes As Byte() = Encoding.UTF8.GetBytes(body)
-        ctx.Response.StatusCode = status
-        ctx.Response.ContentType = If(url.EndsWith(".txt"), "text/plain", "text/html") & "; charset=utf-8"
-        ctx.Response.ContentLength64 = bytes.Length
-        ctx.Response.OutputStream.Write(bytes, 0, bytes.Length)
-        ctx.Response.Close()
+        Dim head As String = "HTTP/1.0 " & status & If(status = 200, " OK", " Not Found") & vbCrLf &
+            "Content-Type: " & If(url.EndsWith(".txt"), "text/plain", "text/html") & "; charset=utf-8" & vbCrLf &
+            "Content-Length: " & bytes.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf
+        Dim headBytes As Byte() = Encoding.ASCII.GetBytes(head)
+        stream.Write(headBytes, 0, headBytes.Length)
+        stream.Write(bytes, 0, bytes.Length)
     End Sub
 
     ' The i= parameter as text: %xx decoded and + read as a space.

@@ -9,7 +9,7 @@ Imports deltacalc8web
 Public NotInheritable Class StandInServer
     Implements IDisposable
     Friend ReadOnly Updates As String = Path.Combine(Path.GetTempPath(), "lookuptests-" & Guid.NewGuid().ToString("N"))
-    Private ReadOnly listener As HttpListener
+    Private ReadOnly listener As Sockets.TcpListener
 
     Public Sub New()
         Directory.CreateDirectory(Updates)

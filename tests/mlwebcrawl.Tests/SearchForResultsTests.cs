@@ -7,7 +7,7 @@ using Xunit;
 /// <summary>Starts the stand-in server (stubs/server) in this process and makes it the HTTP proxy.</summary>
 public sealed class StandInServer : IDisposable
 {
-    private readonly HttpListener listener;
+    private readonly System.Net.Sockets.TcpListener listener;
 
     public StandInServer()
     {
