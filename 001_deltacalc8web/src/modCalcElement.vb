@@ -403,7 +403,9 @@ L0:
 	''' when a counter bearing is needed and the code lacks one.</summary>
 	Public Sub GenerateProductcode()
 		Dim inv As System.Globalization.CultureInfo = System.Globalization.CultureInfo.InvariantCulture
-		CalcProductcode = dpelementProductcode & "-D" & dpelementInnendurchmesserA.ToString("0.#", inv)
+		' Only types 1 to 8 have a configuration page; for the others its boxes still hold an earlier type's code.
+		If dpelementPrimaerelementTyp >= 1 And dpelementPrimaerelementTyp <= 8 Then CalcProductcode = dpelementProductcode Else CalcProductcode = ""
+		CalcProductcode = CalcProductcode & "-D" & dpelementInnendurchmesserA.ToString("0.#", inv)
 		If IstSonde() And dpelementRechteck = 1 Then CalcProductcode = CalcProductcode & "x" & dpelementInnendurchmesserB.ToString("0.#", inv)
 		If Not IstSonde() Then CalcProductcode = CalcProductcode & "-d" & dpelementOeffnungsdurchmesser.ToString("0.00", inv)
 		If CalcGegenlagerNotwendig And dpelementGegenlager = 0 Then CalcProductcode = CalcProductcode & "/GE"

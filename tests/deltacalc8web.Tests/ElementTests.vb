@@ -48,7 +48,7 @@ Public Class ElementTests
         Assert.InRange(CalcDruckverlust, 0.6 * CalcdpQausl, 0.8 * CalcdpQausl)
         Assert.Equal(282.74, CalcQmaxGrenze, 1)
         Assert.Equal(1.4166, CalcQminGrenze, 3)
-        Assert.Equal("X-D100-d50.00", CalcProductcode)
+        Assert.Equal("-D100-d50.00", CalcProductcode) ' no configuration page for type 10
     End Sub
 
     <Fact>
