@@ -2,11 +2,6 @@
 ' (http://www.wolframalpha.com/input/?i=...) and the update server (http://updates.example/deltacalc/...).
 ' The program reaches it as its http_proxy, so each request arrives with the full address.
 ' Start: mono stubserver.exe [port, default 18808] [updates folder, default "updates" beside the exe]
-Imports System.Globalization
-Imports System.IO
-Imports System.Net
-Imports System.Text
-Imports System.Text.RegularExpressions
 
 Public Module StubServer
     Public Const DefaultPort As Integer = 18808

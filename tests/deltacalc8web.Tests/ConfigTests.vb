@@ -1,6 +1,3 @@
-Imports System.Drawing
-Imports deltacalc8web
-
 <Collection("Globals")>
 Public Class ConfigTests
     ''' <summary>Picks element type index in Combo2 (English tables), which fills the dropdowns from deltadata5.mdb.</summary>

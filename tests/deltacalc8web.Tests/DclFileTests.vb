@@ -1,5 +1,3 @@
-Imports deltacalc8web
-
 ''' <summary>
 ''' Calculation files through the menu handlers' own code (File > Save, New, Open), and the
 ''' Properties and About dialogs.

@@ -1,5 +1,3 @@
-Imports deltacalc8web
-
 ''' <summary>The flow element routines, with the globals set as ReadOberflaeche and the medium routines leave them.</summary>
 <Collection("Globals")>
 Public Class ElementTests

@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports deltacalc8web
-
 <Collection("Globals")>
 Public Class ErrorDialogTests
     ''' <summary>

@@ -1,5 +1,3 @@
-Imports deltacalc8web
-
 <Collection("Globals")>
 Public Class LanguageTests
     ''' <summary>Every key the code and the designers name (German n; English n + 10000).</summary>

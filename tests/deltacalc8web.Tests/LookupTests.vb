@@ -1,7 +1,3 @@
-Imports System.Net
-Imports System.Net.Sockets
-Imports deltacalc8web
-
 ''' <summary>
 ''' Starts the stand-in server (stubs/server) in this process on a free port, serving update files from
 ''' a temporary folder, and makes it the proxy (http_proxy for the native stand-ins, WebRequest's proxy).

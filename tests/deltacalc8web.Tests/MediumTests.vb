@@ -1,5 +1,3 @@
-Imports deltacalc8web
-
 ''' <summary>
 ''' The medium routines of modCalcMedium, fed through the globals as ReadOberflaeche leaves them
 ''' (kPa abs, °C, standard state 101.325 kPa and 0 °C). Expected values worked by hand from the formulas.

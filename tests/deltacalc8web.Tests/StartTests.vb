@@ -1,5 +1,3 @@
-Imports deltacalc8web
-
 <Collection("Globals")>
 Public Class StartTests
     <Fact>

@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports deltacalc8web
-
 ''' <summary>
 ''' Starts the main window once per test run the way the program does: My.MyApplication's
 ''' OnCreateMainForm makes frmMain.DefInstance the main form, then the form is shown, which runs
