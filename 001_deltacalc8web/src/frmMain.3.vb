@@ -28,9 +28,9 @@ Partial Public Class frmMain
         If vrgUseErrHandle Then On Error GoTo L0
         If Check1.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text19.Enabled = True
-            ' &H80000005 and &H8000000F are OLE system colour indices for the window background
-            ' and the button face. They make enabled fields look editable and disabled ones greyed
-            ' out, following the Windows theme.
+            ' SystemColors.Window and SystemColors.Control are the window background and the
+            ' button face. They make enabled fields look editable and disabled ones greyed out,
+            ' following the system theme.
             Text19.BackColor = System.Drawing.SystemColors.Window
             Text20.Enabled = True
             Text20.BackColor = System.Drawing.SystemColors.Window

@@ -13,9 +13,8 @@ Partial Public Class frmMain
             If Option3.Checked Then
                 MediumDetermineMode = False
                 Combo1.Enabled = False
-                ' &H8000000F is the OLE system colour for button face, used as the greyed look of
-                ' a disabled input. &H80000005 below is the system window background for an active
-                ' input.
+                ' SystemColors.Control is the button face, used as the greyed look of a disabled
+                ' input. SystemColors.Window below is the window background for an active input.
                 Combo1.BackColor = System.Drawing.SystemColors.Control
                 Label1.Enabled = False
                 Label2.Enabled = False

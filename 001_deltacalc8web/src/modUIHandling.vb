@@ -343,10 +343,10 @@ fngErrHandle:
         ' vrgInit is cleared only when every step succeeds. The abort path of the handler exits
         ' without changing it.
         vrgInit = False
-        ' Combo2's handler skipped the refill and reset above (vrgInit), so the element type's
-        ' fields and Label29 kept the old language; choosing the reset type again renews them.
+        ' Combo2's handler skipped the refill above (vrgInit), so the element type's fields and
+        ' Label29 kept the old language; choosing the restored type again renews them.
         frmMain.DefInstance.Combo2.SelectedIndex = -1
-        frmMain.DefInstance.Combo2.SelectedIndex = 0
+        frmMain.DefInstance.Combo2.SelectedIndex = dpelementPrimaerelementTyp
         On Error GoTo 0
         Exit Sub
 

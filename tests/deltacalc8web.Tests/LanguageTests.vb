@@ -32,11 +32,15 @@ Public Class LanguageTests
         Dim langFile = Path.Combine(TestProgram.ProgramFolder(), "Lang.set")
         Dim hadFile = File.Exists(langFile)
         Try
+            ' The switch restores the element type last read (Calc! reads the window).
+            form.Combo2.SelectedIndex = 10
+            form.ReadOberflaeche()
             form.mnuGerman_Click(form.mnuGerman, EventArgs.Empty)
             Assert.Equal("Medium aus Liste", form.Option1.Text)
             Assert.Equal("Wasser", form.Combo1.Items(3))
             Assert.Equal("Betriebsdruck, absolut", form.ToolTip1.GetToolTip(form.Text16))
-            Assert.Equal("Bitte einen Wirkdruckgeber wählen.", form.Label29.Text)
+            Assert.Equal(10, form.Combo2.SelectedIndex)
+            Assert.Equal("Blende mit Eck-Druckentnahme nach ISO 5167-2.", form.Label29.Text)
             Assert.True(form.mnuGerman.Checked)
             Assert.Equal(0, fncgGetLanguage())
 
