@@ -21,13 +21,14 @@ Public Class frmErrHandler
     Dim pPenBDot1 As New Pen(Color.Black, 1)
 
     ''' <summary>
-    ''' Created on first access and reused on later accesses, so every caller shares one dialog.
+    ''' Created on first access and reused on later accesses, so every caller shares one dialog; a
+    ''' closed and disposed one is replaced by a new one.
     ''' </summary>
     Public Shared e_DefInstance As frmErrHandler
 
     Public Shared ReadOnly Property DefInstance() As frmErrHandler
         Get
-            If e_DefInstance Is Nothing Then e_DefInstance = New frmErrHandler()
+            If e_DefInstance Is Nothing OrElse e_DefInstance.IsDisposed Then e_DefInstance = New frmErrHandler()
             Return e_DefInstance
         End Get
     End Property
@@ -139,10 +140,10 @@ Public Class frmErrHandler
 
         pErrMail = "mailto:" & ErrRepEMail & "?cc= &bcc= &subject=Deltacalc8web - Error Reporting &body="
         ' %0D%0A is an encoded CR LF, so each field starts a new line in the mail body.
-        pErrMail = pErrMail & lblComment.Text & "%0D%0A" & "Error #: " & Err.Number
-        pErrMail = pErrMail & "%0D%0AError description: " & Err.Description
+        pErrMail = pErrMail & Uri.EscapeDataString(lblComment.Text) & "%0D%0A" & "Error #: " & Err.Number
+        pErrMail = pErrMail & "%0D%0AError description: " & Uri.EscapeDataString(Err.Description)
         pErrMail = pErrMail & "%0D%0AError line: " & Err.Erl & "%0D%0A"
-        pErrMail = pErrMail & "Error source: " & Err.Source & "%0D%0A"
+        pErrMail = pErrMail & "Error source: " & Uri.EscapeDataString(Err.Source) & "%0D%0A"
 
         ' Opening a mailto address hands it to the default mail program. The last argument 1 shows
         ' its window normally.
@@ -171,8 +172,14 @@ Public Class frmErrHandler
         pErrFile = pErrFile & My.Application.Info.AssemblyName & ".ERR"
 
         pErrFileNo = FreeFile()
-        ' Output mode replaces any earlier file, so only the latest report is kept.
-        FileOpen(pErrFileNo, pErrFile, OpenMode.Output)
+        ' Output mode replaces any earlier file, so only the latest report is kept. Where the program
+        ' folder cannot be written to, the report goes to the user's documents folder.
+        Try
+            FileOpen(pErrFileNo, pErrFile, OpenMode.Output)
+        Catch ex As Exception
+            pErrFile = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\" & My.Application.Info.AssemblyName & ".ERR"
+            FileOpen(pErrFileNo, pErrFile, OpenMode.Output)
+        End Try
         PrintLine(pErrFileNo, pErrRep)
         FileClose(pErrFileNo)
 

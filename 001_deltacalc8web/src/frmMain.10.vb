@@ -471,6 +471,8 @@ L0:
         Else
             cmdPDFShow.Visible = False
         End If
+        ' The picture shown so far is released first, which closes its file.
+        If imgDrawing.Image IsNot Nothing Then imgDrawing.Image.Dispose() : imgDrawing.Image = Nothing
         If vrgFileSys.FileExists(vrgJPGFile) Then
             ' Image.FromFile keeps the file open while the image is in use.
             ' The picture is opened by native code, which knows no "\" outside Windows.

@@ -656,8 +656,8 @@ perr:
 
     ''' <summary>
     ''' Reads pressure from Text16 and temperature from Text17 and hands both, with the chosen
-    ''' medium, to IConn. It then shows the raw text last retrieved. A zero is treated like an empty
-    ''' field, while negative values pass the checks.
+    ''' medium, to IConn. It then shows the raw text last retrieved. A zero, or text that is not a
+    ''' number, is treated like an empty field, while negative values pass the checks.
     ''' </summary>
     Private Sub doRetrieve_Click(sender As System.Object, e As System.EventArgs) Handles doRetrieve.Click
         Dim myString As String
@@ -668,10 +668,9 @@ perr:
         ' check for input:
         ' pressure
         If Text16.Text <> "" Then
-            ' CDbl parses with the current culture, and text that is not a number raises an error.
-            ' This sub sets no error handler, so that error leaves the sub before any lookup is
-            ' made.
-            mypressure = CDbl(Text16.Text)
+            ' CDbl parses with the current culture; text that is not a number stays 0 and gets the
+            ' message for 0.
+            If IsNumeric(Text16.Text) Then mypressure = CDbl(Text16.Text)
             If mypressure = 0 Then
                 lblError.Text = "Pressure = '0'!"
                 Exit Sub
@@ -683,7 +682,7 @@ perr:
 
         ' temperature
         If Text17.Text <> "" Then
-            mytemperature = CDbl(Text17.Text)
+            If IsNumeric(Text17.Text) Then mytemperature = CDbl(Text17.Text)
             If mytemperature = 0 Then
                 lblError.Text = "Temperature = '0'!"
                 Exit Sub
@@ -755,12 +754,13 @@ perr:
                 ' The message key is "str" followed by vrgLangOffset + 1844. For example, an
                 ' offset of 2000 reads "str3844".
                 MsgBox(My.Resources.ResourceManager.GetString("str" & CStr(vrgLangOffset + 1844)))
-                ' Both branches continue with the field changes below, so the manual fields are
-                ' disabled whether or not a connection was found.
+                ' Without a connection the list takes over: Option1's handler sets its fields, and
+                ' the lookup's field changes below are skipped.
                 Option1.Checked = True
                 _sbStatusBar_Panel2.ForeColor = Color.IndianRed
                 _sbStatusBar_Panel2.Text = "No Internet"
                 btnGetValues.Enabled = False
+                Exit Sub
             End If
             ' From here on, the manual property fields are disabled and the lookup inputs are
             ' enabled.

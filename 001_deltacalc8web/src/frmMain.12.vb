@@ -20,7 +20,7 @@ Partial Public Class frmMain
         Dim vrlcSamples As Integer = 0
         Dim vrlcDoDetThread As Thread
         Dim vrlcTmpPress As Double
-        Dim vrlcTmpTemp As Double
+        Dim vrlcTmpTemp As String
         Dim vrlcTmpStandardPress As Double
         Dim vrlcTmpStandardTemp As Double
         Dim vrlcMainStatus As Integer
@@ -123,7 +123,7 @@ Partial Public Class frmMain
                                 vrgBlankResult = 0
                                 lblError.Text = "Error getting blank density!"
                                 CalcDetermineError = "Error getting blank density!"
-                                vrgDetermineError = False
+                                vrgDetermineError = True
                             End If
 
                         Case 2
@@ -143,8 +143,7 @@ Partial Public Class frmMain
                             If vrlcDTClass.DENSITY_ERROR = False Then
                                 lblDensityResult.Text = vrlcDTClass.getDensityResult
                                 vrgDensityResult = vrlcDTClass.getDensityResult
-                                lblError.Text = "No Error"
-                                vrgDetermineError = False
+                                If vrgDetermineError = False Then lblError.Text = "No Error"
                             Else
                                 lblDensityResult.Text = "***"
                                 vrgDensityResult = 0
@@ -168,8 +167,7 @@ Partial Public Class frmMain
                             If vrlcDTClass.DENSITY_ERROR = False Then
                                 lblDensityResult.Text = vrlcDTClass.getDensityResult
                                 vrgDensityResult = vrlcDTClass.getDensityResult
-                                lblError.Text = "No Error"
-                                vrgDetermineError = False
+                                If vrgDetermineError = False Then lblError.Text = "No Error"
 
                             Else
                                 lblDensityResult.Text = "***"
@@ -182,8 +180,7 @@ Partial Public Class frmMain
                             If vrlcDTClass.VISCOSITY_ERROR = False Then
                                 lblVviscosityResult.Text = vrlcDTClass.getViscosityResult
                                 vrgViscosityResult = vrlcDTClass.getViscosityResult
-                                lblError.Text = "No Error"
-                                vrgDetermineError = False
+                                If vrgDetermineError = False Then lblError.Text = "No Error"
                                 ' Forcing the count to 4 ends the polling loop as soon as
                                 ' viscosity has been attempted, whether it succeeded or not.
                                 vrlcSamples = 4
@@ -214,8 +211,7 @@ Partial Public Class frmMain
                             If vrlcDTClass.DENSITY_ERROR = False Then
                                 lblDensityResult.Text = vrlcDTClass.getDensityResult
                                 vrgDensityResult = vrlcDTClass.getDensityResult
-                                lblError.Text = "No Error"
-                                vrgDetermineError = False
+                                If vrgDetermineError = False Then lblError.Text = "No Error"
                             Else
                                 lblDensityResult.Text = "***"
                                 vrgDensityResult = 0
@@ -226,8 +222,7 @@ Partial Public Class frmMain
                             If vrlcDTClass.VISCOSITY_ERROR = False Then
                                 lblVviscosityResult.Text = vrlcDTClass.getViscosityResult
                                 vrgViscosityResult = vrlcDTClass.getViscosityResult
-                                lblError.Text = "No Error"
-                                vrgDetermineError = False
+                                If vrgDetermineError = False Then lblError.Text = "No Error"
                                 vrlcSamples = 4
                             Else
                                 lblVviscosityResult.Text = "***"
@@ -263,8 +258,7 @@ Partial Public Class frmMain
                             If vrlcDTClass.DENSITY_ERROR = False Then
                                 lblDensityResult.Text = vrlcDTClass.getDensityResult
                                 vrgDensityResult = vrlcDTClass.getDensityResult
-                                lblError.Text = "No Error"
-                                vrgDetermineError = False
+                                If vrgDetermineError = False Then lblError.Text = "No Error"
                             Else
                                 lblDensityResult.Text = "***"
                                 vrgDensityResult = 0
@@ -275,8 +269,7 @@ Partial Public Class frmMain
                             If vrlcDTClass.VISCOSITY_ERROR = False Then
                                 lblVviscosityResult.Text = vrlcDTClass.getViscosityResult
                                 vrgViscosityResult = vrlcDTClass.getViscosityResult
-                                lblError.Text = "No Error"
-                                vrgDetermineError = False
+                                If vrgDetermineError = False Then lblError.Text = "No Error"
                                 vrlcSamples = 4
                             Else
                                 lblVviscosityResult.Text = "***"

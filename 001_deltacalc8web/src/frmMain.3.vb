@@ -67,7 +67,7 @@ L0:
         Select Case fngErrHandler(cnmMod, "Check1_CheckStateChanged")
             Case enmNextRes
                 Err.Clear()
-                Resume L0
+                Resume
             Case enmResNext
                 Resume Next
                 Err.Clear()
@@ -109,7 +109,7 @@ L0:
         Select Case fngErrHandler(cnmMod, "Check2_CheckStateChanged")
             Case enmNextRes
                 Err.Clear()
-                Resume L0
+                Resume
             Case enmResNext
                 Resume Next
                 Err.Clear()
@@ -147,7 +147,7 @@ L0:
         Select Case fngErrHandler(cnmMod, "Check4_CheckStateChanged")
             Case enmNextRes
                 Err.Clear()
-                Resume L0
+                Resume
             Case enmResNext
                 Resume Next
                 Err.Clear()
@@ -271,7 +271,7 @@ L2:
 		Select Case fngErrHandler(cnmMod, "cmbConfField_SelectedIndexChanged")
 			Case enmNextRes
 				Err.Clear()
-				Resume L2
+				Resume
 			Case enmResNext
 				Resume Next
 				Err.Clear()
@@ -298,7 +298,7 @@ L0:
 		Select Case fngErrHandler(cnmMod, "cmdCopyKey_Click")
 			Case enmNextRes
 				Err.Clear()
-				Resume L0
+				Resume
 			Case enmResNext
 				Resume Next
 				Err.Clear()
@@ -331,7 +331,7 @@ L0:
 		Select Case fngErrHandler(cnmMod, "cmdJPGShow_Click")
 			Case enmNextRes
 				Err.Clear()
-				Resume L0
+				Resume
 			Case enmResNext
 				Resume Next
 				Err.Clear()

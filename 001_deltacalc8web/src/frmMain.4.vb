@@ -49,7 +49,7 @@ L0:
         Select Case fngErrHandler(cnmMod, "cmdPDFShow_Click")
             Case 1
                 Err.Clear()
-                Resume L0
+                Resume
             Case 2
                 Resume Next
                 Err.Clear()
@@ -159,7 +159,7 @@ L0:
         Select Case fngErrHandler(cnmMod, "Combo2_SelectedIndexChanged")
             Case 1
                 Err.Clear()
-                Resume L0
+                Resume
             Case 2
                 Resume Next
                 Err.Clear()
@@ -567,7 +567,7 @@ L0:
             End If
             If Combo3.SelectedIndex = 21 Then
                 If Combo4.SelectedIndex = 0 Then
-                    dpelementInnendurchmesserA = 899.9#
+                    dpelementInnendurchmesserA = 899.8#
                     dpelementWandstaerkeRohrleitung = 7.1#
                 End If
                 If Combo4.SelectedIndex = 1 Then
@@ -629,7 +629,7 @@ L0:
         Select Case fngErrHandler(cnmMod, "Combo3_SelectedIndexChanged")
             Case 1
                 Err.Clear()
-                Resume L0
+                Resume
             Case 2
                 Resume Next
                 Err.Clear()

@@ -423,7 +423,7 @@ Partial Public Class frmMain
 			If Combo3.SelectedIndex = 21 Then
 				
 				If Combo4.SelectedIndex = 0 Then
-					dpelementInnendurchmesserA = 899.9
+					dpelementInnendurchmesserA = 899.8
 					dpelementWandstaerkeRohrleitung = 7.1
 				End If
 				If Combo4.SelectedIndex = 1 Then
@@ -485,7 +485,7 @@ EH:
 		Select Case fngErrHandler(cnmMod, "Combo4_SelectedIndexChanged")
 			Case 1
 				Err.Clear()
-				Resume EH
+				Resume
 			Case 2
 				Resume Next
 				Err.Clear()
@@ -511,7 +511,7 @@ EH:
 		Select Case fngErrHandler(cnmMod, "Combo8_SelectedIndexChanged")
 			Case 1
 				Err.Clear()
-				Resume EH
+				Resume
 			Case 2
 				Resume Next
 				Err.Clear()
@@ -648,10 +648,10 @@ EH:
 			Exit Sub
 		End If
 		
-		' This depends on fehlerfile still holding the exact viscosity message from the check
-		' above; changing that text in one place but not the other makes this path use
-		' vrgViscosityResult instead of computing viscosity.
-		If Option19.Checked = True And fehlerfile <> "Error getting viscosity! Assume viscosity." Then
+		' The lookup's own message of this run decides, not fehlerfile, which a later step or an
+		' earlier run may have set; changing that text in one place but not the other makes this
+		' path use vrgViscosityResult instead of computing viscosity.
+		If Option19.Checked = True And CalcDetermineError <> "Error getting viscosity! Assume viscosity." Then
 			CalcViskositaet = vrgViscosityResult
 		Else
 			BerechneViskositaet()
@@ -682,7 +682,7 @@ EH:
 		Select Case fngErrHandler(cnmMod, "Command1_Click")
 			Case 1
 				Err.Clear()
-				Resume EH
+				Resume
 			Case 2
 				Resume Next
 				Err.Clear()

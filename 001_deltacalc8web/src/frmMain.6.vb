@@ -49,8 +49,8 @@ Partial Public Class frmMain
         'gesichert.
         
         dpOeffnungsdurchmesser = dpelementOeffnungsdurchmesser
-        ' These copies are written back when the search leaves the allowed range, so a failed fit
-        ' restores the element values.
+        ' These copies are written back when the search leaves the allowed range or gives up, so a
+        ' failed fit restores the element values and the flow.
         dpInnendurchmesserA = dpelementInnendurchmesserA
         dpQausl = flowdataQausl
         
@@ -115,12 +115,13 @@ Partial Public Class frmMain
             dpZaehler = dpZaehler + 1
             If dpZaehler > 50 Then dpFehler = 0.2
             If dpZaehler > 100 Then dpFehler = 0.15
-            If dpZaehler < 150 Then dpFehler = 0.1
+            If dpZaehler > 150 Then dpFehler = 0.1
         
             'Berechnungen:
             If dpZaehler = 200 Then
                 MsgBox(My.Resources.ResourceManager.GetString("str" & (vrgLangOffset + 1822)))
                 'Berechnungszeit ist zu lang. Neue Einstellung erforderlich.
+                dpelementOeffnungsdurchmesser = dpOeffnungsdurchmesser : dpelementInnendurchmesserA = dpInnendurchmesserA : flowdataQausl = dpQausl
                 Exit Sub
             End If
             
@@ -262,6 +263,7 @@ Partial Public Class frmMain
                 ElseIf CalcdpQausl > (0.35 * flowdataDruck) Then
                     'Differenzdruck darf nicht groesser sein als ein drittel der Druck
                     MsgBox(My.Resources.ResourceManager.GetString("str" & (vrgLangOffset + 1820))) '"Gewaehlter Durchfluss kann mit gewaehlten Daten nicht berechnet werden"
+                    flowdataQausl = dpQausl
                     Exit Sub
                 Else
                     ' The ratio is inverted compared with the diameter updates: a drop four times
@@ -282,10 +284,10 @@ Partial Public Class frmMain
         Exit Sub
 L0:     '
         ' This is reached only when vrgUseErrHandle is True; otherwise errors go up to the caller.
-        ' fngErrHandler returns 1 to resume at L0, 2 to continue after the failing statement and 3
-        ' to end the handler.
+        ' fngErrHandler returns 1 to retry the failing statement, 2 to continue after it and 3 to
+        ' end the handler.
         Select Case fngErrHandler(cnmMod, "Command3_Click")
-            Case 1: Err.Clear(): Resume L0
+            Case 1: Err.Clear(): Resume
             Case 2: Resume Next: Err.Clear()
             Case 3: Err.Clear(): On Error GoTo 0: Exit Sub
         End Select 'Error-handling
@@ -312,7 +314,7 @@ L0:     '
 L0:     '
 
         Select Case fngErrHandler(cnmMod, "Command4_Click")
-            Case 1: Err.Clear(): Resume L0
+            Case 1: Err.Clear(): Resume
             Case 2: Resume Next: Err.Clear()
             Case 3: Err.Clear(): On Error GoTo 0: Exit Sub
         End Select 'Error-handling
@@ -337,7 +339,7 @@ L0:     '
 L0:     '
 
         Select Case fngErrHandler(cnmMod, "Command5_Click")
-            Case 1: Err.Clear(): Resume L0
+            Case 1: Err.Clear(): Resume
             Case 2: Resume Next: Err.Clear()
             Case 3: Err.Clear(): On Error GoTo 0: Exit Sub
         End Select 'Error-handling
@@ -360,7 +362,7 @@ L0:     '
 L0:     '
 
         Select Case fngErrHandler(cnmMod, "Command6_Click")
-            Case 1: Err.Clear(): Resume L0
+            Case 1: Err.Clear(): Resume
             Case 2: Resume Next: Err.Clear()
             Case 3: Err.Clear(): On Error GoTo 0: Exit Sub
         End Select 'Error-handling
@@ -391,7 +393,7 @@ L0:     '
 L0:     '
         
         Select Case fngErrHandler(cnmMod, "frmMain_KeyDown")
-            Case 1: Err.Clear(): Resume L0
+            Case 1: Err.Clear(): Resume
             Case 2: Resume Next: Err.Clear()
             Case 3: Err.Clear(): On Error GoTo 0: Exit Sub
         End Select 'Error-handling

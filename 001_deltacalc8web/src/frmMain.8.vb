@@ -293,8 +293,7 @@ ERROR_HANDLER:
                     VorherSpeichern = False
                 End If
 
-                ' mnuFileOpen shows its dialog only when sFile is empty, and only mnuFileNew
-                ' clears it here.
+                ' Called with a sender, mnuFileOpen always shows its dialog.
                 Call mnuFileOpen_Click(mnuFileOpen, New System.EventArgs())
 
             Case "_tbToolBar_Button3"
@@ -436,8 +435,9 @@ ERROR_HANDLER:
 
         If vrgUseErrHandle = True Then On Error GoTo ERROR_HANDLER
 
-        ' If a file is already set, it is reloaded without showing the dialog.
-        If sFile = "" Then
+        ' The dialog is shown while no file is set, and always for the menu and the toolbar. A call
+        ' without a sender (the start with a file on the command line) opens sFile directly.
+        If sFile = "" Or Not eventSender Is Nothing Then
 
             Dim rvResult As System.Windows.Forms.DialogResult
 

@@ -255,7 +255,7 @@ Err_:
         ' other results fall through to End Sub.
         Select Case fngErrHandler(cnmMod, "WriteOberflaeche")
             Case 1
-                Resume Err_
+                Resume
             Case 2
                 Resume Next
             Case 3

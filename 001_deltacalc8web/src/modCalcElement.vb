@@ -133,7 +133,7 @@ Module modCalcElement
 		Exit Sub
 L0:
 		Select Case fngErrHandler(cnmMod, "BerechneInnendurchmesser")
-			Case 1 : Err.Clear() : Resume L0
+			Case 1 : Err.Clear() : Resume
 			Case 2 : Resume Next
 			Case 3 : Err.Clear() : Exit Sub
 		End Select
@@ -154,7 +154,7 @@ L0:
 		Exit Sub
 L0:
 		Select Case fngErrHandler(cnmMod, "BerechneZeta")
-			Case 1 : Err.Clear() : Resume L0
+			Case 1 : Err.Clear() : Resume
 			Case 2 : Resume Next
 			Case 3 : Err.Clear() : Exit Sub
 		End Select
@@ -296,7 +296,7 @@ L0:
 		Exit Sub
 L0:
 		Select Case fngErrHandler(cnmMod, "BerechneDifferenzdruck")
-			Case 1 : Err.Clear() : Resume L0
+			Case 1 : Err.Clear() : Resume
 			Case 2 : Resume Next
 			Case 3 : Err.Clear() : Exit Sub
 		End Select
@@ -328,7 +328,7 @@ L0:
 		Exit Sub
 L0:
 		Select Case fngErrHandler(cnmMod, "frequencycheck")
-			Case 1 : Err.Clear() : Resume L0
+			Case 1 : Err.Clear() : Resume
 			Case 2 : Resume Next
 			Case 3 : Err.Clear() : Exit Sub
 		End Select
@@ -352,7 +352,7 @@ L0:
 		Exit Sub
 L0:
 		Select Case fngErrHandler(cnmMod, "Gegenlager")
-			Case 1 : Err.Clear() : Resume L0
+			Case 1 : Err.Clear() : Resume
 			Case 2 : Resume Next
 			Case 3 : Err.Clear() : Exit Sub
 		End Select
@@ -393,7 +393,7 @@ L0:
 		Exit Sub
 L0:
 		Select Case fngErrHandler(cnmMod, "BerechneLimits")
-			Case 1 : Err.Clear() : Resume L0
+			Case 1 : Err.Clear() : Resume
 			Case 2 : Resume Next
 			Case 3 : Err.Clear() : Exit Sub
 		End Select

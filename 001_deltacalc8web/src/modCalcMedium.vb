@@ -133,7 +133,7 @@ Module modCalcMedium
 		Exit Sub
 L0:
 		Select Case fngErrHandler(cnmMod, "BerechneDichte")
-			Case 1 : Err.Clear() : Resume L0
+			Case 1 : Err.Clear() : Resume
 			Case 2 : Resume Next : Err.Clear()
 			Case 3 : Err.Clear() : On Error GoTo 0 : Exit Sub
 		End Select
@@ -176,7 +176,7 @@ L0:
 		Exit Sub
 L0:
 		Select Case fngErrHandler(cnmMod, "BerechneViskositaet")
-			Case 1 : Err.Clear() : Resume L0
+			Case 1 : Err.Clear() : Resume
 			Case 2 : Resume Next : Err.Clear()
 			Case 3 : Err.Clear() : On Error GoTo 0 : Exit Sub
 		End Select
@@ -207,7 +207,7 @@ L0:
 		Exit Sub
 L0:
 		Select Case fngErrHandler(cnmMod, "BerechneIsentropenkoeffizient")
-			Case 1 : Err.Clear() : Resume L0
+			Case 1 : Err.Clear() : Resume
 			Case 2 : Resume Next : Err.Clear()
 			Case 3 : Err.Clear() : On Error GoTo 0 : Exit Sub
 		End Select

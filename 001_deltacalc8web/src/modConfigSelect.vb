@@ -233,7 +233,7 @@ Err_Handler:
         If Not IsDBNull(vrlConfTemp.Fields(1).Value) And vrlConfTemp.Fields(1).Value IsNot Nothing Then
             frmMain.DefInstance.txtTypeInfo.Text = CStr(vrlConfTemp.Fields(1).Value)
         End If
-        If Not IsDBNull(vrlConfTemp.Fields(vrlConfTemp.Fields.Count - 2).Value) And vrlConfTemp.Fields(vrlConfTemp.Fields.Count - 2).Value <> "" Then frmMain.DefInstance.txtTypeDesc.Text = CStr(vrlConfTemp.Fields(vrlConfTemp.Fields.Count - 2).Value)
+        If Not IsDBNull(vrlConfTemp.Fields(vrlConfTemp.Fields.Count - 2).Value) AndAlso vrlConfTemp.Fields(vrlConfTemp.Fields.Count - 2).Value <> "" Then frmMain.DefInstance.txtTypeDesc.Text = CStr(vrlConfTemp.Fields(vrlConfTemp.Fields.Count - 2).Value)
         ' With 10 columns this gives columns 2 to 7, i.e. six dropdowns.
         vrlItemLimit = (vrlConfTemp.Fields.Count - 3)
         For vrlField = 2 To vrlItemLimit
@@ -275,12 +275,13 @@ Err_Handler:
             Do
                 'If Not isNull then add the Items
                 If Not IsDBNull(vrlConfTemp.Fields(vrlField).Value) And vrlConfTemp.Fields(vrlField).Value IsNot Nothing Then
+                    ' An option without a text is left out, so the codes stay in line with the entries.
                     If Not IsDBNull(vrlConfTemp.Fields(vrlConfTemp.Fields.Count - 2).Value) Then
                         cmbConfField(vrgActualCombo).Items.Add(vrlConfTemp.Fields((vrlConfTemp.Fields.Count - 2)).Value)
+                        vrgItems(vrgActualCombo).ItemCode(vrlItem) = CStr(vrlConfTemp.Fields(vrlField).Value)
+                        vrgItems(vrgActualCombo).ItemDesc(vrlItem) = CStr(vrlConfTemp.Fields(vrlConfTemp.Fields.Count - 2).Value)
+                        vrlItem = vrlItem + 1
                     End If
-                    vrgItems(vrgActualCombo).ItemCode(vrlItem) = CStr(vrlConfTemp.Fields(vrlField).Value)
-                    vrgItems(vrgActualCombo).ItemDesc(vrlItem) = CStr(vrlConfTemp.Fields(vrlConfTemp.Fields.Count - 2).Value)
-                    vrlItem = vrlItem + 1
                 End If
                 subgMoveNext()
                 ' Exit the loop if the EOF is reached
@@ -427,7 +428,7 @@ Err_Handler:
 		vrlHelpTemp.MoveFirst()
 		Do 
 			'Exit if empty String is in FieldName
-			If Not IsDBNull(vrlHelpTemp.Fields("ConfigFieldName").Value) And vrlHelpTemp.Fields("ConfigFieldName").Value <> "" Then
+			If Not IsDBNull(vrlHelpTemp.Fields("ConfigFieldName").Value) AndAlso vrlHelpTemp.Fields("ConfigFieldName").Value <> "" Then
 				If (vrlHelpTemp.Fields("ConfigFieldName").Value = vrlFieldName) Then
 					vrgItems(vrlComboNum).ItemEditText = vrlHelpTemp.Fields("ConfigFieldName").Value
 					If Not IsDBNull(vrlHelpTemp.Fields("EditField").Value) Then vrgItems(vrlComboNum).ItemEdit = vrlHelpTemp.Fields("EditField").Value

@@ -189,6 +189,7 @@ Module modIntnetDownload
 				fncGInternetGetFile = False
 			End If
 		End If
+		InternetCloseHandle(vrlUnused)
 		
 		On Error GoTo 0
 		Exit Function
@@ -222,6 +223,7 @@ ErrorHandler:
 		Dim vrlURLFileNameVersion As String
 		Dim vrlSaveToFileVersion As String
 		Dim vrlOverwriteExisting As Boolean
+		Dim vrlNewVersion As Version = Nothing
 		
 		If vrgUseErrHandle Then On Error GoTo ErrorHandler
 		vrlURLFileNameVersion = "http://updates.example/deltacalc/versinfo.txt"
@@ -260,7 +262,8 @@ ErrorHandler:
 					vrgNewVersionLocation = Trim(vrgNewVersionLocation)
 				End If
 				
-				If vrgNewVersion > vrgCurrentVersion Then
+				' Compared as version numbers, so 8.10.0 counts as newer than 8.9.0.
+				If Version.TryParse(vrgNewVersion, vrlNewVersion) AndAlso vrlNewVersion > New Version(vrgCurrentVersion) Then
 					fncgCheckForVersion = True
 					vrgNewVersionExists = True
 				Else

@@ -59,22 +59,22 @@ Module modUIHandling
                     End If
                 Case "MenuStrip"
                     ctl.Font = fntForm
-                    If Val(ctl.Text) Then
+                    If Val(ctl.Tag) Then
                         ctl.Text = My.Resources.ResourceManager.GetString("str" & (vrgLangOffset + Val(ctl.Tag)))
                     End If
                 Case "TabControl"
                     ctl.Font = fntForm
-                    If Val(ctl.Text) Then
+                    If Val(ctl.Tag) Then
                         ctl.Text = My.Resources.ResourceManager.GetString("str" & (vrgLangOffset + Val(ctl.Tag)))
                     End If
                 Case "TabPage"
                     ctl.Font = fntForm
-                    If Val(ctl.Text) Then
+                    If Val(ctl.Tag) Then
                         ctl.Text = My.Resources.ResourceManager.GetString("str" & (vrgLangOffset + Val(ctl.Tag)))
                     End If
                 Case "ToolStrip"
                     ctl.Font = fntForm
-                    If Val(ctl.Text) Then
+                    If Val(ctl.Tag) Then
                         ctl.Text = My.Resources.ResourceManager.GetString("str" & (vrgLangOffset + Val(ctl.Tag)))
                     End If
                 Case "Button"

@@ -74,7 +74,8 @@ namespace mlwebcrawl{
 				// one entry per unit.
 				theResults.Add("Kg/m³", num);
 				System.Diagnostics.Debug.Print(tresult.ToString()+" "+num);
-			}else{
+			}else if(theResultString != ERROR_INFO){
+				// A failed fetch keeps its own error; only a page without the value gets the searcher's.
 				setLastError(searcher.getLastError());
 			}
 		}
@@ -89,7 +90,8 @@ namespace mlwebcrawl{
 				double num = Convert.ToDouble(tresult,local);
 				theResults.Add("Pa s", num);
 				System.Diagnostics.Debug.Print(tresult.ToString()+" "+num);
-			}else{
+			}else if(theResultString != ERROR_INFO){
+				// A failed fetch keeps its own error; only a page without the value gets the searcher's.
 				setLastError(searcher.getLastError());
 			}
 		}

@@ -12,7 +12,7 @@ namespace mlwebcrawl{
 		[DllImport("wininet.dll")] 
 		private extern static bool InternetGetConnectedState(out int Description, int ReservedValue);
 		
-		private const string ERROR_INFO = "ERROR";
+		protected const string ERROR_INFO = "ERROR";
 		private static bool connected = false;
 		
 		private string lastRetrieved = "";
@@ -35,12 +35,13 @@ namespace mlwebcrawl{
 				if(isConnected()){
 					this.lastURL = getURL;
 				    theHttpRequest = System.Net.WebRequest.Create(getURL);
-    				theHttpResponse = theHttpRequest.GetResponse();
-    				inStream = new System.IO.StreamReader(theHttpResponse.GetResponseStream());
-    				lastRetrieved = inStream.ReadToEnd();
-    				// Closing frees the connection; under Mono an open response holds one of the two per
-    				// server, so the third lookup of doDetermine waited for the timeout.
-    				theHttpResponse.Close();
+    				// Disposing the reader and the response frees the connection, also when reading fails;
+    				// under Mono an open response holds one of the two per server, so the third lookup of
+    				// doDetermine waited for the timeout.
+    				using(theHttpResponse = theHttpRequest.GetResponse())
+    				using(inStream = new System.IO.StreamReader(theHttpResponse.GetResponseStream())){
+    					lastRetrieved = inStream.ReadToEnd();
+    				}
 				}else{
 					lastRetrieved = ERROR_INFO;
 				}

@@ -30,6 +30,25 @@ Public Class ConfigTests
     End Sub
 
     <Fact>
+    Public Sub HelpRowWithoutNameTypeWithoutDescriptionAndOptionWithoutTextAreSkipped()
+        Dim mdb = Path.Combine(TestProgram.ProgramFolder(), cngConfPriceDataFile)
+        Dim shipped = File.ReadAllBytes(mdb)
+        Try
+            File.WriteAllText(mdb, File.ReadAllText(mdb).
+                Replace("<ConfigHelp ConfigFieldName=""FLU""", "<ConfigHelp EditField=""false""/>" & vbLf & "<ConfigHelp ConfigFieldName=""FLU""").
+                Replace(" Text=""Averaging pitot probe, profile width 15 mm""", "").
+                Replace("<PRB-15-CONFIG-EN ID=""5"" FLU=""-FGV"" Text=""Threaded socket with ball valve""/>", "<PRB-15-CONFIG-EN ID=""5"" FLU=""-FGV""/>"))
+            ShowType(3)
+            Assert.Equal(8, vrgNumOfCombos)
+            Assert.Equal({"Process connection", "Threaded weld-on socket", "Flanged mounting"}, cmbConfField(0).Items.Cast(Of String)())
+            Assert.Equal({"", "-FG", "-FL"}, vrgItems(0).ItemCode.Take(3))
+            Assert.True(vrgItems(0).Mandatory And vrgItems(0).DrawingField)
+        Finally
+            File.WriteAllBytes(mdb, shipped)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ChoiceBuildsCodeWithValueCombiAddAndConstantFieldsAndFindsTheDrawing()
         Dim jpg = Path.Combine(TestProgram.ProgramFolder(), "Drawings", "JPG", "PRB-22L4_HO.jpg")
         Directory.CreateDirectory(Path.GetDirectoryName(jpg))

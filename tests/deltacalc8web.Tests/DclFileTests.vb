@@ -87,6 +87,22 @@ Public Class DclFileTests
         Assert.Equal(250, Val(form.Text37.Text))
         form.ReadOberflaeche()
         AssertSameGlobals(saved)
+
+        ' File > Open with a file loaded asks for the file to open; cancelling keeps the loaded one.
+        Dim asked As String = Nothing
+        Using answer As New Timer With {.Interval = 200}
+            AddHandler answer.Tick,
+                Sub()
+                    For Each dialog In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "DialogForm").ToList()
+                        asked = dialog.Text
+                        dialog.Close()
+                    Next
+                End Sub
+            answer.Start()
+            form.mnuFileOpen.PerformClick()
+        End Using
+        Assert.Equal("oeffnen/open", asked)
+        Assert.Equal(Path.Combine(folder, "calc.dc8"), sFile)
     End Sub
 
     <Fact>

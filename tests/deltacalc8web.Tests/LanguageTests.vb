@@ -49,6 +49,15 @@ Public Class LanguageTests
             Assert.Equal("Water", form.Combo1.Items(3))
             Assert.Equal("Operating pressure, absolute", form.ToolTip1.GetToolTip(form.Text16))
             Assert.Equal(10000, fncgGetLanguage())
+
+            ' A tab page takes its caption from its Tag, as the other controls do.
+            Dim other As New Form()
+            Dim page As New TabPage("Tab") With {.Tag = "1100"}
+            other.Controls.Add(New TabControl())
+            CType(other.Controls(0), TabControl).TabPages.Add(page)
+            LoadResstrings(other)
+            Assert.Equal(Global.deltacalc8web.My.Resources.ResourceManager.GetString("str11100"), page.Text)
+            other.Dispose()
         Finally
             If vrgLangOffset <> 10000 Then form.mnuEnglish_Click(form.mnuEnglish, EventArgs.Empty)
             If Not hadFile Then File.Delete(langFile)

@@ -63,6 +63,33 @@ Public Class LookupTests
         Assert.Equal(0.0, lookup.getViscosityResult())
     End Sub
 
+    ''' <summary>
+    ''' The hidden lookup button that Calc! clicks with Online lookup checked: it waits for the worker
+    ''' and shows the three values, or flags the first one that failed.
+    ''' </summary>
+    <Fact>
+    Public Sub LookupButtonShowsTheValuesOrFlagsTheFailedStandardDensity()
+        Dim form = TestProgram.MainForm()
+        form.cmbMedium.SelectedIndex = form.cmbMedium.FindStringExact("water (steam)")
+        form.Text16.Text = "500" : form.Text17.Text = "20"
+        form.txtStandardCalcPress.Text = "101.325" : form.txtStandardCalcTemp.Text = "20"
+        TestProgram.Click(form.btnGetValues)
+        Assert.False(vrgDetermineError)
+        Assert.Equal("No Error", form.lblError.Text)
+        Assert.Equal(998.2, vrgBlankResult, 3)
+        Assert.Equal(998.2, vrgDensityResult, 3)
+        Assert.Equal(1.002, vrgViscosityResult, 3)
+
+        ' An empty standard temperature is handed on as it is; the standard density then fails, and
+        ' the later steps do not clear that.
+        form.txtStandardCalcTemp.Text = ""
+        TestProgram.Click(form.btnGetValues)
+        Assert.True(vrgDetermineError)
+        Assert.Equal("Error getting blank density!", form.lblError.Text)
+        Assert.Equal("Error getting blank density!", CalcDetermineError)
+        form.txtStandardCalcTemp.Text = "0"
+    End Sub
+
     <Fact>
     Public Sub CheckForVersionComparesTheServedVersion()
         Dim info As String = Path.Combine(server.Updates, "versinfo.txt")
@@ -75,6 +102,10 @@ Public Class LookupTests
         File.WriteAllLines(info, {"Version: 7.9.2", "Location: updates.example/deltacalc/download.html"})
         Assert.False(fncgCheckForVersion())
         Assert.Equal("7.9.2", vrgNewVersion)
+
+        ' Compared as numbers: major 10 is newer than 8.
+        File.WriteAllLines(info, {"Version: 10.0.0", "Location: updates.example/deltacalc/download.html"})
+        Assert.True(fncgCheckForVersion())
 
         File.Delete(info)
         Assert.False(fncgCheckForVersion())
