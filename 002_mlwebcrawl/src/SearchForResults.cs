@@ -62,10 +62,8 @@ namespace mlwebcrawl{
 			int cPointBefore = 0;
 			int i;
 			// A null or empty separator defaults to ".".
-			bool is_Nothing = (Equals(separator, null) || Equals(separator, ""));
-			if(is_Nothing) separator = ".";
-			is_Nothing = (digits>=0);
-			if(!is_Nothing){//prefix is negative --> dig zeros and insert point before number string
+			if(string.IsNullOrEmpty(separator)) separator = ".";
+			if(digits<0){//prefix is negative --> dig zeros and insert point before number string
 				//take the current point of the string
 				cPoint = numString.IndexOf(separator);
 				//the length is after the shift point
@@ -85,8 +83,7 @@ namespace mlwebcrawl{
 				//insert the separator before the result string
 				rString = separator + rString;
 			}else{
-				is_Nothing = (digits <=0);
-				if(!is_Nothing){//prefix is positive --> dig zeros and append them to the string
+				if(digits>0){//prefix is positive --> dig zeros and append them to the string
 					//take the current point of the string
 					cPoint = numString.IndexOf(separator);
 					//the length is number of digits before the shift point
