@@ -13,10 +13,10 @@ namespace mlwebcrawl{
 		private string temperature = "";
 		private string pressure = "";
 		private string medium = "";
-		string urldensitystring1 = "http://www.wolframalpha.com/input/?i=density+";
-		string urlviscositystring1 = "http://www.wolframalpha.com/input/?i=viscosity+";
-		string  urlstring2 = " kpa+";
-		string urlstring3 = "+deg C";
+		string densityUrl = "http://www.wolframalpha.com/input/?i=density+";
+		string viscosityUrl = "http://www.wolframalpha.com/input/?i=viscosity+";
+		string pressureUnit = " kpa+";
+		string temperatureUnit = "+deg C";
 
 		/// <summary>
 		/// One dictionary is reused and cleared per call, so a returned reference changes on the
@@ -27,7 +27,7 @@ namespace mlwebcrawl{
 		/// Numbers are parsed with en-US rules so the decimal point is read the same on any machine
 		/// culture.
 		/// </summary>
-		private CultureInfo local = new CultureInfo("en-US");
+		private CultureInfo usCulture = new CultureInfo("en-US");
 		
 		private SearchForResults searcher = new SearchForResults();
 		
@@ -53,11 +53,11 @@ namespace mlwebcrawl{
 			theResults.Clear();
 			string theResultString;
 			
-			theURL = urldensitystring1 + medium + "+" + pressure + urlstring2 + temperature + urlstring3;
+			theURL = densityUrl + medium + "+" + pressure + pressureUnit + temperature + temperatureUnit;
 			theResultString =  retrieveURL(theURL);
 			searchForDensityResults(theResultString);
 			
-			theURL = urlviscositystring1 + medium + "+" + pressure + urlstring2 + temperature + urlstring3;
+			theURL = viscosityUrl + medium + "+" + pressure + pressureUnit + temperature + temperatureUnit;
 			theResultString =  retrieveURL(theURL);
 			searchForViscosityResults(theResultString);
 			
@@ -65,15 +65,13 @@ namespace mlwebcrawl{
 		}
 		
 		private void searchForDensityResults(string theResultString){
-			string tresult="";
-			tresult="";
-			tresult = searcher.getKgPerCubicMeter(theResultString);
+			string tresult = searcher.getKgPerCubicMeter(theResultString);
 			if(tresult!=""){
-				double num = Convert.ToDouble(tresult,local);
+				double num = Convert.ToDouble(tresult,usCulture);
 				// Add throws on a duplicate key; the clear at the start of each public call keeps
 				// one entry per unit.
 				theResults.Add("Kg/m³", num);
-				System.Diagnostics.Debug.Print(tresult.ToString()+" "+num);
+				System.Diagnostics.Debug.Print(tresult+" "+num);
 			}else if(theResultString != ERROR_INFO){
 				// A failed fetch keeps its own error; only a page without the value gets the searcher's.
 				setLastError(searcher.getLastError());
@@ -81,15 +79,13 @@ namespace mlwebcrawl{
 		}
 		
 		private void searchForViscosityResults(string theResultString){
-			string tresult="";
-			tresult="";
-			tresult = searcher.getPascals(theResultString);
+			string tresult = searcher.getPascals(theResultString);
 			// getPascals returns "ERROR" when the exponent form cannot be rebuilt, and "" when no
 			// quote precedes the unit.
-			if(tresult!="" && tresult!="ERROR"){
-				double num = Convert.ToDouble(tresult,local);
+			if(tresult!="" && tresult!=ERROR_INFO){
+				double num = Convert.ToDouble(tresult,usCulture);
 				theResults.Add("Pa s", num);
-				System.Diagnostics.Debug.Print(tresult.ToString()+" "+num);
+				System.Diagnostics.Debug.Print(tresult+" "+num);
 			}else if(theResultString != ERROR_INFO){
 				// A failed fetch keeps its own error; only a page without the value gets the searcher's.
 				setLastError(searcher.getLastError());

@@ -74,4 +74,4 @@ namespace mlwebcrawl{
 			return InternetGetConnectedState(out Desc, 0);
 		} 
 	}//of class InetGet
-}//of Namespace MlWebCrawl
+}//of namespace mlwebcrawl
