@@ -34,34 +34,34 @@ Public Class frmErrHandler
     End Property
 
     ''' <summary>
-    ''' The four choice buttons set vrgErrCont to 1 (repeat), 2 (next), 3 (exit procedure) or 4
-    ''' (quit) before closing. The dialog passes the choice back only through this value, not
+    ''' The four choice buttons set vrgErrCont to cngRepeatCommand, cngNextCommand, cngExitProc or
+    ''' cngQuitApp before closing. The dialog passes the choice back only through this value, not
     ''' through DialogResult.
     ''' </summary>
     Private Sub cmdRepeat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRepeat.Click
         ' Error Handling User Choice Action: Repeat The Process
-        vrgErrCont = 1
+        vrgErrCont = cngRepeatCommand
         ' Dismiss the dialog box.
         Me.Close()
     End Sub
 
     Private Sub cmdGotoNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGotoNext.Click
         ' Error Handling User Choice Action: Goto Next Function
-        vrgErrCont = 2
+        vrgErrCont = cngNextCommand
         ' Dismiss the dialog box.
         Me.Close()
     End Sub
 
     Private Sub cmdExitProc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExitProc.Click
         ' Error Handling User Choice Action: Exit Procedure
-        vrgErrCont = 3
+        vrgErrCont = cngExitProc
         ' Dismiss the dialog box.
         Me.Close()
     End Sub
 
     Private Sub cmdQuitApp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdQuitApp.Click
         ' Error Handling User Choice Action: Quit Application
-        vrgErrCont = 4
+        vrgErrCont = cngQuitApp
         ' Dismiss the dialog box
         Me.Close()
     End Sub

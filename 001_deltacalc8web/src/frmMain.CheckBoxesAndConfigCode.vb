@@ -62,16 +62,16 @@ Partial Public Class frmMain
         On Error GoTo 0
         Exit Sub
 L0:
-        ' fngErrHandler picks the recovery. enmResNext carries on after the failing statement, and
-        ' enmCancel leaves the handler.
+        ' fngErrHandler picks the recovery. cngNextCommand carries on after the failing statement, and
+        ' cngExitProc leaves the handler.
         Select Case fngErrHandler(cnmMod, "Check1_CheckStateChanged")
-            Case enmNextRes
+            Case cngRepeatCommand
                 Err.Clear()
                 Resume
-            Case enmResNext
+            Case cngNextCommand
                 Resume Next
                 Err.Clear()
-            Case enmCancel
+            Case cngExitProc
                 Err.Clear()
                 On Error GoTo 0
                 Exit Sub
@@ -107,13 +107,13 @@ L0:
         Exit Sub
 L0:
         Select Case fngErrHandler(cnmMod, "Check2_CheckStateChanged")
-            Case enmNextRes
+            Case cngRepeatCommand
                 Err.Clear()
                 Resume
-            Case enmResNext
+            Case cngNextCommand
                 Resume Next
                 Err.Clear()
-            Case enmCancel
+            Case cngExitProc
                 Err.Clear()
                 On Error GoTo 0
                 Exit Sub
@@ -145,13 +145,13 @@ L0:
         Exit Sub
 L0:
         Select Case fngErrHandler(cnmMod, "Check4_CheckStateChanged")
-            Case enmNextRes
+            Case cngRepeatCommand
                 Err.Clear()
                 Resume
-            Case enmResNext
+            Case cngNextCommand
                 Resume Next
                 Err.Clear()
-            Case enmCancel
+            Case cngExitProc
                 Err.Clear()
                 On Error GoTo 0
                 Exit Sub
@@ -269,13 +269,13 @@ L0:
 		Exit Sub
 L2: 
 		Select Case fngErrHandler(cnmMod, "cmbConfField_SelectedIndexChanged")
-			Case enmNextRes
+			Case cngRepeatCommand
 				Err.Clear()
 				Resume
-			Case enmResNext
+			Case cngNextCommand
 				Resume Next
 				Err.Clear()
-			Case enmCancel
+			Case cngExitProc
 				Err.Clear()
 				On Error GoTo 0
 				Exit Sub
@@ -296,13 +296,13 @@ L2:
 		Exit Sub
 L0: 
 		Select Case fngErrHandler(cnmMod, "cmdCopyKey_Click")
-			Case enmNextRes
+			Case cngRepeatCommand
 				Err.Clear()
 				Resume
-			Case enmResNext
+			Case cngNextCommand
 				Resume Next
 				Err.Clear()
-			Case enmCancel
+			Case cngExitProc
 				Err.Clear()
 				On Error GoTo 0
 				Exit Sub
@@ -329,13 +329,13 @@ L0:
 		Exit Sub
 L0: 
 		Select Case fngErrHandler(cnmMod, "cmdJPGShow_Click")
-			Case enmNextRes
+			Case cngRepeatCommand
 				Err.Clear()
 				Resume
-			Case enmResNext
+			Case cngNextCommand
 				Resume Next
 				Err.Clear()
-			Case enmCancel
+			Case cngExitProc
 				Err.Clear()
 				On Error GoTo 0
 				Exit Sub

@@ -62,19 +62,19 @@ Partial Public Class frmMain
         Exit Sub
 
 perr:
-        ' The handler's answer picks the recovery. 1 runs the failing statement again, 2 carries
-        ' on with the statement after it, and 3 leaves the sub. Any other value falls through to
+        ' The handler's answer picks the recovery. cngRepeatCommand runs the failing statement again,
+        ' cngNextCommand carries on with the statement after it, and cngExitProc leaves the sub. Any other value falls through to
         ' the end of the sub without resuming.
         Select Case fngErrHandler(cnmMod, "subgInitControls")
-            Case 1
+            Case cngRepeatCommand
                 Err.Clear()
                 ' This retry repeats for as long as the statement keeps failing and the handler
                 ' keeps returning 1.
                 Resume
-            Case 2
+            Case cngNextCommand
                 Err.Clear()
                 Resume Next
-            Case 3
+            Case cngExitProc
                 Err.Clear()
                 On Error GoTo 0
                 Exit Sub

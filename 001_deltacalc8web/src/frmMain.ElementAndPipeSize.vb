@@ -43,17 +43,17 @@ Partial Public Class frmMain
         On Error GoTo 0
         Exit Sub
 L0:
-        ' The result of fngErrHandler picks the recovery. 2 continues with the statement after the
-        ' one that failed, and 3 leaves the sub. Any value other than 1 to 3 falls through to the
-        ' end of the sub.
+        ' The result of fngErrHandler picks the recovery. cngNextCommand continues with the statement
+        ' after the one that failed, and cngExitProc leaves the sub. Any other value falls through
+        ' to the end of the sub.
         Select Case fngErrHandler(cnmMod, "cmdPDFShow_Click")
-            Case 1
+            Case cngRepeatCommand
                 Err.Clear()
                 Resume
-            Case 2
+            Case cngNextCommand
                 Resume Next
                 Err.Clear()
-            Case 3
+            Case cngExitProc
                 Err.Clear()
                 On Error GoTo 0
                 Exit Sub
@@ -157,13 +157,13 @@ L0:
 L0:
         ' Same recovery codes as in cmdPDFShow_Click.
         Select Case fngErrHandler(cnmMod, "Combo2_SelectedIndexChanged")
-            Case 1
+            Case cngRepeatCommand
                 Err.Clear()
                 Resume
-            Case 2
+            Case cngNextCommand
                 Resume Next
                 Err.Clear()
-            Case 3
+            Case cngExitProc
                 Err.Clear()
                 On Error GoTo 0
                 Exit Sub
@@ -627,13 +627,13 @@ L0:
 L0:
         ' Same recovery codes as in cmdPDFShow_Click.
         Select Case fngErrHandler(cnmMod, "Combo3_SelectedIndexChanged")
-            Case 1
+            Case cngRepeatCommand
                 Err.Clear()
                 Resume
-            Case 2
+            Case cngNextCommand
                 Resume Next
                 Err.Clear()
-            Case 3
+            Case cngExitProc
                 Err.Clear()
                 On Error GoTo 0
                 Exit Sub

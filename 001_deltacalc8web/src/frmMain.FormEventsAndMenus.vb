@@ -219,16 +219,16 @@ Partial Public Class frmMain
 		On Error GoTo 0
 		Exit Sub
 errHandler:
-		' A return of 1 retries the failing statement, 2 continues after it, and 3 leaves the
-		' procedure. Any other value falls through to the end.
+		' cngRepeatCommand retries the failing statement, cngNextCommand continues after it, and
+		' cngExitProc leaves the procedure. Any other value falls through to the end.
 		Select Case fngErrHandler(cnmMod, "frmMain_Load")
-			Case 1
+			Case cngRepeatCommand
 				Err.Clear()
 				Resume
-			Case 2
+			Case cngNextCommand
 				Resume Next
 				Err.Clear()
-			Case 3
+			Case cngExitProc
 				Err.Clear()
 				On Error GoTo 0
 				Exit Sub
@@ -255,13 +255,13 @@ errHandler:
 		Exit Sub
 errHandler:
 		Select Case fngErrHandler(cnmMod, "frmMain_FormClosed")
-			Case 1
+			Case cngRepeatCommand
 				Err.Clear()
 				Resume
-			Case 2
+			Case cngNextCommand
 				Resume Next
 				Err.Clear()
-			Case 3
+			Case cngExitProc
 				Err.Clear()
 				On Error GoTo 0
 				Exit Sub
@@ -284,13 +284,13 @@ errHandler:
 		Exit Sub
 errHandler:
 		Select Case fngErrHandler(cnmMod, "imgErrorDisplay_DoubleClick")
-			Case 1
+			Case cngRepeatCommand
 				Err.Clear()
 				Resume
-			Case 2
+			Case cngNextCommand
 				Resume Next
 				Err.Clear()
-			Case 3
+			Case cngExitProc
 				Err.Clear()
 				On Error GoTo 0
 				Exit Sub
@@ -315,12 +315,12 @@ errHandler:
 		Exit Sub
 errHandler:
 		Select Case fngErrHandler(cnmMod, "cmdGenErr_Click")
-			Case 1
+			Case cngRepeatCommand
 				Err.Clear()
 				Resume
-			Case 2
+			Case cngNextCommand
 				Resume Next
-			Case 3
+			Case cngExitProc
 				Err.Clear()
 				On Error GoTo 0
 				Exit Sub
@@ -340,13 +340,13 @@ errHandler:
 		Exit Sub
 errHandler:
 		Select Case fngErrHandler(cnmMod, "mnuEnglish_Click")
-			Case 1
+			Case cngRepeatCommand
 				Err.Clear()
 				Resume
-			Case 2
+			Case cngNextCommand
 				Resume Next
 				Err.Clear()
-			Case 3
+			Case cngExitProc
 				Err.Clear()
 				On Error GoTo 0
 				Exit Sub
@@ -399,13 +399,13 @@ errHandler:
 		Exit Sub
 errHandler:
 		Select Case fngErrHandler(cnmMod, "mnuFileSaveAs_Click")
-			Case 1
+			Case cngRepeatCommand
 				Err.Clear()
 				Resume
-			Case 2
+			Case cngNextCommand
 				Resume Next
 				Err.Clear()
-			Case 3
+			Case cngExitProc
 				Err.Clear()
 				On Error GoTo 0
 				Exit Sub
@@ -425,13 +425,13 @@ errHandler:
 		Exit Sub
 errHandler:
 		Select Case fngErrHandler(cnmMod, "mnuGerman_Click")
-			Case 1
+			Case cngRepeatCommand
 				Err.Clear()
 				Resume
-			Case 2
+			Case cngNextCommand
 				Resume Next
 				Err.Clear()
-			Case 3
+			Case cngExitProc
 				Err.Clear()
 				On Error GoTo 0
 				Exit Sub
@@ -518,13 +518,13 @@ errHandler:
 		Exit Sub
 errHandler:
 		Select Case fngErrHandler(cnmMod, "Option1_CheckedChanged")
-			Case 1
+			Case cngRepeatCommand
 				Err.Clear()
 				Resume
-			Case 2
+			Case cngNextCommand
 				Resume Next
 				Err.Clear()
-			Case 3
+			Case cngExitProc
 				Err.Clear()
 				On Error GoTo 0
 				Exit Sub
@@ -551,13 +551,13 @@ errHandler:
 		Exit Sub
 errHandler:
 		Select Case fngErrHandler(cnmMod, "Option11_CheckedChanged")
-			Case 1
+			Case cngRepeatCommand
 				Err.Clear()
 				Resume
-			Case 2
+			Case cngNextCommand
 				Resume Next
 				Err.Clear()
-			Case 3
+			Case cngExitProc
 				Err.Clear()
 				On Error GoTo 0
 				Exit Sub
@@ -583,13 +583,13 @@ errHandler:
 		Exit Sub
 errHandler:
 		Select Case fngErrHandler(cnmMod, "Option12_CheckedChanged")
-			Case 1
+			Case cngRepeatCommand
 				Err.Clear()
 				Resume
-			Case 2
+			Case cngNextCommand
 				Resume Next
 				Err.Clear()
-			Case 3
+			Case cngExitProc
 				Err.Clear()
 				On Error GoTo 0
 				Exit Sub
@@ -614,13 +614,13 @@ errHandler:
 		Exit Sub
 errHandler:
 		Select Case fngErrHandler(cnmMod, "Option14_CheckedChanged")
-			Case 1
+			Case cngRepeatCommand
 				Err.Clear()
 				Resume
-			Case 2
+			Case cngNextCommand
 				Resume Next
 				Err.Clear()
-			Case 3
+			Case cngExitProc
 				Err.Clear()
 				On Error GoTo 0
 				Exit Sub
@@ -706,13 +706,13 @@ errHandler:
 		Exit Sub
 errHandler:
 		Select Case fngErrHandler(cnmMod, "Option2_CheckedChanged")
-			Case 1
+			Case cngRepeatCommand
 				Err.Clear()
 				Resume
-			Case 2
+			Case cngNextCommand
 				Resume Next
 				Err.Clear()
-			Case 3
+			Case cngExitProc
 				Err.Clear()
 				On Error GoTo 0
 				Exit Sub

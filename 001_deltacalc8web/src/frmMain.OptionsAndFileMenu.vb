@@ -61,16 +61,16 @@ Partial Public Class frmMain
         End If
         Exit Sub
 ERROR_HANDLER: 
-		' fngErrHandler picks the recovery. 1 retries the failing statement, which can loop if the
-		' fault persists. 2 skips it and continues. 3 leaves the method.
+		' fngErrHandler picks the recovery. cngRepeatCommand retries the failing statement, which can
+		' loop if the fault persists. cngNextCommand skips it and continues. cngExitProc leaves the method.
 		Select Case fngErrHandler(cnmMod,"Option3_CheckedChanged")
-			Case 1
+			Case cngRepeatCommand
 				Err.Clear()
 				Resume 
-			Case 2
+			Case cngNextCommand
 				Err.Clear()
 				Resume Next
-            Case 3
+            Case cngExitProc
                 Err.Clear()
                 Exit Sub
 		End Select
@@ -135,13 +135,13 @@ ERROR_HANDLER:
         Exit Sub
 ERROR_HANDLER: 
 		Select Case fngErrHandler(cnmMod,"Option4_CheckedChanged")
-			Case 1
+			Case cngRepeatCommand
 				Err.Clear()
 				Resume 
-			Case 2
+			Case cngNextCommand
 				Err.Clear()
 				Resume Next
-            Case 3
+            Case cngExitProc
                 Err.Clear()
                 Exit Sub
 
@@ -173,13 +173,13 @@ ERROR_HANDLER:
         Exit Sub
 ERROR_HANDLER: 
 		Select Case fngErrHandler(cnmMod,"Option5_CheckedChanged")
-			Case 1
+			Case cngRepeatCommand
 				Err.Clear()
 				Resume 
-			Case 2
+			Case cngNextCommand
 				Err.Clear()
 				Resume Next
-            Case 3
+            Case cngExitProc
                 Err.Clear()
                 Exit Sub
 
@@ -209,13 +209,13 @@ ERROR_HANDLER:
         Exit Sub
 ERROR_HANDLER: 
 		Select Case fngErrHandler(cnmMod,"Option6_CheckedChanged")
-			Case 1
+			Case cngRepeatCommand
 				Err.Clear()
 				Resume 
-			Case 2
+			Case cngNextCommand
 				Err.Clear()
 				Resume Next
-            Case 3
+            Case cngExitProc
                 Err.Clear()
                 Exit Sub
 
@@ -251,13 +251,13 @@ ERROR_HANDLER:
         Exit Sub
 ERROR_HANDLER: 
 		Select Case fngErrHandler(cnmMod,"VScrollBar1_Scroll")
-			Case 1
+			Case cngRepeatCommand
 				Err.Clear()
 				Resume 
-			Case 2
+			Case cngNextCommand
 				Err.Clear()
 				Resume Next
-            Case 3
+            Case cngExitProc
                 Err.Clear()
                 Exit Sub
 
@@ -303,13 +303,13 @@ ERROR_HANDLER:
 ERROR_HANDLER: 
 
         Select Case fngErrHandler(cnmMod, "tbToolBar_ButtonClick")
-            Case 1
+            Case cngRepeatCommand
                 Err.Clear()
                 Resume
-            Case 2
+            Case cngNextCommand
                 Err.Clear()
                 Resume Next
-            Case 3
+            Case cngExitProc
                 Err.Clear()
                 Exit Sub
 
@@ -322,13 +322,13 @@ Public Sub mnuHelpAbout_Click(ByVal eventSender As System.Object, ByVal eventArg
         Exit Sub
 ERROR_HANDLER:
         Select Case fngErrHandler(cnmMod, "mnuHelpAbout_Click")
-            Case 1
+            Case cngRepeatCommand
                 Err.Clear()
                 Resume
-            Case 2
+            Case cngNextCommand
                 Err.Clear()
                 Resume Next
-            Case 3
+            Case cngExitProc
                 Err.Clear()
                 Exit Sub
 
@@ -347,13 +347,13 @@ End Sub
         Exit Sub
 ERROR_HANDLER: 
 		Select Case fngErrHandler(cnmMod,"mnuFileProperties_Click")
-			Case 1
+			Case cngRepeatCommand
 				Err.Clear()
 				Resume 
-			Case 2
+			Case cngNextCommand
 				Err.Clear()
 				Resume Next
-            Case 3
+            Case cngExitProc
                 Err.Clear()
                 Exit Sub
 
@@ -411,13 +411,13 @@ ERROR_HANDLER:
         Exit Sub
 ERROR_HANDLER:
         Select Case fngErrHandler(cnmMod, "mnuFileSave_Click")
-            Case 1
+            Case cngRepeatCommand
                 Err.Clear()
                 Resume
-            Case 2
+            Case cngNextCommand
                 Err.Clear()
                 Resume Next
-            Case 3
+            Case cngExitProc
                 Err.Clear()
                 Exit Sub
 
@@ -487,13 +487,13 @@ ERROR_HANDLER:
         Exit Sub
 ERROR_HANDLER:
         Select Case fngErrHandler(cnmMod, "mnuFileOpen_Click")
-            Case 1
+            Case cngRepeatCommand
                 Err.Clear()
                 Resume
-            Case 2
+            Case cngNextCommand
                 Err.Clear()
                 Resume Next
-            Case 3
+            Case cngExitProc
                 Err.Clear()
                 Exit Sub
 
@@ -520,13 +520,13 @@ SKIP_NEW:
         Exit Sub
 ERROR_HANDLER:
         Select Case fngErrHandler(cnmMod, "mnuFileNew_Click")
-            Case 1
+            Case cngRepeatCommand
                 Err.Clear()
                 Resume
-            Case 2
+            Case cngNextCommand
                 Err.Clear()
                 Resume Next
-            Case 3
+            Case cngExitProc
                 Err.Clear()
                 Exit Sub
 
@@ -664,13 +664,13 @@ End Sub
         Exit Sub
 ERROR_HANDLER:
         Select Case fngErrHandler(cnmMod, "ResetOberflaeche")
-            Case 1
+            Case cngRepeatCommand
                 Err.Clear()
                 Resume
-            Case 2
+            Case cngNextCommand
                 Err.Clear()
                 Resume Next
-            Case 3
+            Case cngExitProc
                 Err.Clear()
                 Exit Sub
 

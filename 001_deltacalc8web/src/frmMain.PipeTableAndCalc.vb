@@ -480,16 +480,16 @@ Partial Public Class frmMain
 		On Error GoTo 0
 		Exit Sub
 EH: 
-		' The value from fngErrHandler decides how to go on: 2 resumes after the failing
-		' statement, 3 leaves the sub.
+		' The value from fngErrHandler decides how to go on: cngNextCommand resumes after the failing
+		' statement, cngExitProc leaves the sub.
 		Select Case fngErrHandler(cnmMod, "Combo4_SelectedIndexChanged")
-			Case 1
+			Case cngRepeatCommand
 				Err.Clear()
 				Resume
-			Case 2
+			Case cngNextCommand
 				Resume Next
 				Err.Clear()
-			Case 3
+			Case cngExitProc
 				Err.Clear()
 				On Error GoTo 0
 				Exit Sub
@@ -509,13 +509,13 @@ EH:
 		Exit Sub
 EH: 
 		Select Case fngErrHandler(cnmMod, "Combo8_SelectedIndexChanged")
-			Case 1
+			Case cngRepeatCommand
 				Err.Clear()
 				Resume
-			Case 2
+			Case cngNextCommand
 				Resume Next
 				Err.Clear()
-			Case 3
+			Case cngExitProc
 				Err.Clear()
 				On Error GoTo 0
 				Exit Sub
@@ -680,13 +680,13 @@ EH:
 		Exit Sub
 EH: 
 		Select Case fngErrHandler(cnmMod, "Command1_Click")
-			Case 1
+			Case cngRepeatCommand
 				Err.Clear()
 				Resume
-			Case 2
+			Case cngNextCommand
 				Resume Next
 				Err.Clear()
-			Case 3
+			Case cngExitProc
 				Err.Clear()
 				On Error GoTo 0
 				Exit Sub

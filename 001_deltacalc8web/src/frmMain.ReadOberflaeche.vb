@@ -285,16 +285,16 @@ Partial Public Class frmMain
         On Error GoTo 0
         Exit Sub
 L0:
-        ' A result of 1 retries the failing statement, 2 continues with the statement after it,
-        ' and 3 leaves the sub. Any other result falls through to the end of the sub.
+        ' cngRepeatCommand retries the failing statement, cngNextCommand continues with the statement
+        ' after it, and cngExitProc leaves the sub. Any other result falls through to the end of the sub.
         Select Case fngErrHandler(cnmMod, "ReadOberflaeche")
-            Case 1
+            Case cngRepeatCommand
                 err.Clear()
                 Resume
-            Case 2
+            Case cngNextCommand
                 err.Clear()
                 Resume Next
-            Case 3
+            Case cngExitProc
                 err.Clear()
                 On Error GoTo 0
                 Exit Sub
@@ -324,13 +324,13 @@ L0:
         Exit Sub
 L0:
         Select Case fngErrHandler(cnmMod, "txtValueEntry_TextChanged")
-            Case 1
+            Case cngRepeatCommand
                 err.Clear()
                 Resume
-            Case 2
+            Case cngNextCommand
                 err.Clear()
                 Resume Next
-            Case 3
+            Case cngExitProc
                 err.Clear()
                 On Error GoTo 0
                 Exit Sub
@@ -350,13 +350,13 @@ L0:
         Exit Sub
 L0:
         Select Case fngErrHandler(cnmMod, "txtValueEntry_Leave")
-            Case 1
+            Case cngRepeatCommand
                 err.Clear()
                 Resume
-            Case 2
+            Case cngNextCommand
                 err.Clear()
                 Resume Next
-            Case 3
+            Case cngExitProc
                 err.Clear()
                 On Error GoTo 0
                 Exit Sub
@@ -490,13 +490,13 @@ L0:
 
 L0:
         Select Case fngErrHandler(cnmMod, "sublCompileDrawingFileName")
-            Case 1
+            Case cngRepeatCommand
                 err.Clear()
                 Resume
-            Case 2
+            Case cngNextCommand
                 err.Clear()
                 Resume Next
-            Case 3
+            Case cngExitProc
                 err.Clear()
                 On Error GoTo 0
                 Exit Sub

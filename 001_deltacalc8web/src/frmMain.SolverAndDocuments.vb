@@ -284,12 +284,12 @@ Partial Public Class frmMain
         Exit Sub
 L0:     '
         ' This is reached only when vrgUseErrHandle is True; otherwise errors go up to the caller.
-        ' fngErrHandler returns 1 to retry the failing statement, 2 to continue after it and 3 to
-        ' end the handler.
+        ' fngErrHandler returns cngRepeatCommand to retry the failing statement, cngNextCommand to
+        ' continue after it and cngExitProc to end the handler.
         Select Case fngErrHandler(cnmMod, "Command3_Click")
-            Case 1: Err.Clear(): Resume
-            Case 2: Resume Next: Err.Clear()
-            Case 3: Err.Clear(): On Error GoTo 0: Exit Sub
+            Case cngRepeatCommand : Err.Clear(): Resume
+            Case cngNextCommand : Resume Next: Err.Clear()
+            Case cngExitProc : Err.Clear(): On Error GoTo 0: Exit Sub
         End Select 'Error-handling
         On Error GoTo 0
     
@@ -314,9 +314,9 @@ L0:     '
 L0:     '
 
         Select Case fngErrHandler(cnmMod, "Command4_Click")
-            Case 1: Err.Clear(): Resume
-            Case 2: Resume Next: Err.Clear()
-            Case 3: Err.Clear(): On Error GoTo 0: Exit Sub
+            Case cngRepeatCommand : Err.Clear(): Resume
+            Case cngNextCommand : Resume Next: Err.Clear()
+            Case cngExitProc : Err.Clear(): On Error GoTo 0: Exit Sub
         End Select 'Error-handling
         On Error GoTo 0
     
@@ -339,9 +339,9 @@ L0:     '
 L0:     '
 
         Select Case fngErrHandler(cnmMod, "Command5_Click")
-            Case 1: Err.Clear(): Resume
-            Case 2: Resume Next: Err.Clear()
-            Case 3: Err.Clear(): On Error GoTo 0: Exit Sub
+            Case cngRepeatCommand : Err.Clear(): Resume
+            Case cngNextCommand : Resume Next: Err.Clear()
+            Case cngExitProc : Err.Clear(): On Error GoTo 0: Exit Sub
         End Select 'Error-handling
         On Error GoTo 0
     
@@ -362,9 +362,9 @@ L0:     '
 L0:     '
 
         Select Case fngErrHandler(cnmMod, "Command6_Click")
-            Case 1: Err.Clear(): Resume
-            Case 2: Resume Next: Err.Clear()
-            Case 3: Err.Clear(): On Error GoTo 0: Exit Sub
+            Case cngRepeatCommand : Err.Clear(): Resume
+            Case cngNextCommand : Resume Next: Err.Clear()
+            Case cngExitProc : Err.Clear(): On Error GoTo 0: Exit Sub
         End Select 'Error-handling
         On Error GoTo 0
         
@@ -393,9 +393,9 @@ L0:     '
 L0:     '
         
         Select Case fngErrHandler(cnmMod, "frmMain_KeyDown")
-            Case 1: Err.Clear(): Resume
-            Case 2: Resume Next: Err.Clear()
-            Case 3: Err.Clear(): On Error GoTo 0: Exit Sub
+            Case cngRepeatCommand : Err.Clear(): Resume
+            Case cngNextCommand : Resume Next: Err.Clear()
+            Case cngExitProc : Err.Clear(): On Error GoTo 0: Exit Sub
         End Select 'Error-handling
         On Error GoTo 0
     End Sub

@@ -251,14 +251,14 @@ Partial Public Class frmMain
         Exit Sub
 
 Err_:
-        ' Result 2 continues with the statement after the failing one and 3 leaves the routine;
+        ' cngNextCommand continues with the statement after the failing one and cngExitProc leaves the routine;
         ' other results fall through to End Sub.
         Select Case fngErrHandler(cnmMod, "WriteOberflaeche")
-            Case 1
+            Case cngRepeatCommand
                 Resume
-            Case 2
+            Case cngNextCommand
                 Resume Next
-            Case 3
+            Case cngExitProc
                 Exit Sub
         End Select
     End Sub

@@ -38,11 +38,11 @@ Friend Class frmOptions
 
 Err_Handler:
 		Select Case fngErrHandler(cnmMod, "cmdOK_Click")
-			Case 1
+			Case cngRepeatCommand
 				Err.Clear() : Resume
-			Case 2
+			Case cngNextCommand
 				Resume Next
-			Case 3
+			Case cngExitProc
 				Err.Clear() : Exit Sub
 		End Select
 	End Sub

@@ -133,9 +133,9 @@ Module modCalcElement
 		Exit Sub
 L0:
 		Select Case fngErrHandler(cnmMod, "BerechneInnendurchmesser")
-			Case 1 : Err.Clear() : Resume
-			Case 2 : Resume Next
-			Case 3 : Err.Clear() : Exit Sub
+			Case cngRepeatCommand : Err.Clear() : Resume
+			Case cngNextCommand : Resume Next
+			Case cngExitProc : Err.Clear() : Exit Sub
 		End Select
 	End Sub
 
@@ -154,9 +154,9 @@ L0:
 		Exit Sub
 L0:
 		Select Case fngErrHandler(cnmMod, "BerechneZeta")
-			Case 1 : Err.Clear() : Resume
-			Case 2 : Resume Next
-			Case 3 : Err.Clear() : Exit Sub
+			Case cngRepeatCommand : Err.Clear() : Resume
+			Case cngNextCommand : Resume Next
+			Case cngExitProc : Err.Clear() : Exit Sub
 		End Select
 	End Sub
 
@@ -296,9 +296,9 @@ L0:
 		Exit Sub
 L0:
 		Select Case fngErrHandler(cnmMod, "BerechneDifferenzdruck")
-			Case 1 : Err.Clear() : Resume
-			Case 2 : Resume Next
-			Case 3 : Err.Clear() : Exit Sub
+			Case cngRepeatCommand : Err.Clear() : Resume
+			Case cngNextCommand : Resume Next
+			Case cngExitProc : Err.Clear() : Exit Sub
 		End Select
 	End Sub
 
@@ -328,9 +328,9 @@ L0:
 		Exit Sub
 L0:
 		Select Case fngErrHandler(cnmMod, "frequencycheck")
-			Case 1 : Err.Clear() : Resume
-			Case 2 : Resume Next
-			Case 3 : Err.Clear() : Exit Sub
+			Case cngRepeatCommand : Err.Clear() : Resume
+			Case cngNextCommand : Resume Next
+			Case cngExitProc : Err.Clear() : Exit Sub
 		End Select
 	End Sub
 
@@ -352,9 +352,9 @@ L0:
 		Exit Sub
 L0:
 		Select Case fngErrHandler(cnmMod, "Gegenlager")
-			Case 1 : Err.Clear() : Resume
-			Case 2 : Resume Next
-			Case 3 : Err.Clear() : Exit Sub
+			Case cngRepeatCommand : Err.Clear() : Resume
+			Case cngNextCommand : Resume Next
+			Case cngExitProc : Err.Clear() : Exit Sub
 		End Select
 	End Sub
 
@@ -393,9 +393,9 @@ L0:
 		Exit Sub
 L0:
 		Select Case fngErrHandler(cnmMod, "BerechneLimits")
-			Case 1 : Err.Clear() : Resume
-			Case 2 : Resume Next
-			Case 3 : Err.Clear() : Exit Sub
+			Case cngRepeatCommand : Err.Clear() : Resume
+			Case cngNextCommand : Resume Next
+			Case cngExitProc : Err.Clear() : Exit Sub
 		End Select
 	End Sub
 

@@ -133,9 +133,9 @@ Module modCalcMedium
 		Exit Sub
 L0:
 		Select Case fngErrHandler(cnmMod, "BerechneDichte")
-			Case 1 : Err.Clear() : Resume
-			Case 2 : Resume Next : Err.Clear()
-			Case 3 : Err.Clear() : On Error GoTo 0 : Exit Sub
+			Case cngRepeatCommand : Err.Clear() : Resume
+			Case cngNextCommand : Resume Next : Err.Clear()
+			Case cngExitProc : Err.Clear() : On Error GoTo 0 : Exit Sub
 		End Select
 		On Error GoTo 0
 	End Sub
@@ -176,9 +176,9 @@ L0:
 		Exit Sub
 L0:
 		Select Case fngErrHandler(cnmMod, "BerechneViskositaet")
-			Case 1 : Err.Clear() : Resume
-			Case 2 : Resume Next : Err.Clear()
-			Case 3 : Err.Clear() : On Error GoTo 0 : Exit Sub
+			Case cngRepeatCommand : Err.Clear() : Resume
+			Case cngNextCommand : Resume Next : Err.Clear()
+			Case cngExitProc : Err.Clear() : On Error GoTo 0 : Exit Sub
 		End Select
 		On Error GoTo 0
 	End Sub
@@ -207,9 +207,9 @@ L0:
 		Exit Sub
 L0:
 		Select Case fngErrHandler(cnmMod, "BerechneIsentropenkoeffizient")
-			Case 1 : Err.Clear() : Resume
-			Case 2 : Resume Next : Err.Clear()
-			Case 3 : Err.Clear() : On Error GoTo 0 : Exit Sub
+			Case cngRepeatCommand : Err.Clear() : Resume
+			Case cngNextCommand : Resume Next : Err.Clear()
+			Case cngExitProc : Err.Clear() : On Error GoTo 0 : Exit Sub
 		End Select
 		On Error GoTo 0
 	End Sub

@@ -157,12 +157,12 @@ Module modConfigSelect
 ' leaves the routine. After 3 a Boolean function returns False.
 Err_Handler:
         Select Case fngErrHandler(cnmMod, "fncgChangeConfigSensor")
-            Case 1 ' Continue
+            Case cngRepeatCommand
                 Err.Clear() : Resume
-            Case 2 ' Resume Next
+            Case cngNextCommand
                 Resume Next
                 Err.Clear()
-            Case 3 ' Exit
+            Case cngExitProc
                 Err.Clear() : Exit Function
         End Select
         Exit Function
@@ -192,12 +192,12 @@ Err_Handler:
 
 Err_Handler:
         Select Case fngErrHandler(cnmMod, "fncgConnectToConfigData")
-            Case 1 ' Continue
+            Case cngRepeatCommand
                 Err.Clear() : Resume
-            Case 2 ' Resume Next
+            Case cngNextCommand
                 Resume Next
                 Err.Clear()
-            Case 3 ' Exit
+            Case cngExitProc
                 Err.Clear() : Exit Function
         End Select
         Exit Function
@@ -302,12 +302,12 @@ Err_Handler:
 
 Err_Handler:
         Select Case fngErrHandler(cnmMod, "fncgFillConfigCombos")
-            Case 1 ' Continue
+            Case cngRepeatCommand
                 Err.Clear() : Resume
-            Case 2 ' Resume Next
+            Case cngNextCommand
                 Resume Next
                 Err.Clear()
-            Case 3 ' Exit
+            Case cngExitProc
                 Err.Clear() : Exit Function
         End Select
         Exit Function
@@ -342,12 +342,12 @@ Err_Handler:
 		
 Err_Handler: 
 		Select Case fngErrHandler(cnmMod, "subgAddComboBox")
-			Case 1 ' Continue
+			Case cngRepeatCommand
 				Err.Clear() : Resume
-			Case 2 ' Resume Next
+			Case cngNextCommand
 				Resume Next
 				Err.Clear()
-			Case 3 ' Exit
+			Case cngExitProc
 				Err.Clear() : Exit Sub
 		End Select
 		Exit Sub
@@ -379,12 +379,12 @@ Err_Handler:
 
 Err_Handler:
         Select Case fngErrHandler(cnmMod, "subgUnloadAllCombos")
-            Case 1 ' Continue
+            Case cngRepeatCommand
                 Err.Clear() : Resume
-            Case 2 ' Resume Next
+            Case cngNextCommand
                 Resume Next
                 Err.Clear()
-            Case 3 ' Exit
+            Case cngExitProc
                 Err.Clear() : Exit Sub
         End Select
         Exit Sub
@@ -404,12 +404,12 @@ Err_Handler:
 		
 Err_Handler: 
 		Select Case fngErrHandler(cnmMod, "fncgCheckBackSlash")
-			Case 1 ' Continue
+			Case cngRepeatCommand
 				Err.Clear() : Resume
-			Case 2 ' Resume Next
+			Case cngNextCommand
 				Resume Next
 				Err.Clear()
-			Case 3 ' Exit
+			Case cngExitProc
 				Err.Clear() : Exit Function
 		End Select
 		Exit Function
@@ -461,12 +461,12 @@ Err_Handler:
 
 Err_Handler:
         Select Case fngErrHandler(cnmMod, "sublGetHelpInfo")
-            Case 1 ' Continue
+            Case cngRepeatCommand
                 Err.Clear() : Resume
-            Case 2 ' Resume Next
+            Case cngNextCommand
                 Resume Next
                 Err.Clear()
-            Case 3 ' Exit
+            Case cngExitProc
                 Err.Clear() : Exit Sub
         End Select
         Exit Sub
@@ -504,12 +504,12 @@ Err_Handler:
 		
 Err_Handler: 
 		Select Case fngErrHandler(cnmMod, "fncgInputHandleAndCheck")
-			Case 1 ' Continue
+			Case cngRepeatCommand
 				Err.Clear() : Resume
-			Case 2 ' Resume Next
+			Case cngNextCommand
 				Resume Next
 				Err.Clear()
-			Case 3 ' Exit
+			Case cngExitProc
 				Err.Clear() : Exit Function
 		End Select
 		Exit Function
@@ -618,12 +618,12 @@ Err_Handler:
 		
 Err_Handler: 
 		Select Case fngErrHandler(cnmMod, "fncgNumericInputHandle")
-			Case 1 ' Continue
+			Case cngRepeatCommand
 				Err.Clear() : Resume
-			Case 2 ' Resume Next
+			Case cngNextCommand
 				Resume Next
 				Err.Clear()
-			Case 3 ' Exit
+			Case cngExitProc
 				Err.Clear() : Exit Function
 		End Select
 		Exit Function
@@ -669,12 +669,12 @@ Err_Handler:
 		
 Err_Handler: 
 		Select Case fngErrHandler(cnmMod, "fnclFindMaxOfDecs")
-			Case 1 ' Continue
+			Case cngRepeatCommand
 				Err.Clear() : Resume
-			Case 2 ' Resume Next
+			Case cngNextCommand
 				Resume Next
 				Err.Clear()
-			Case 3 ' Exit
+			Case cngExitProc
 				Err.Clear() : Exit Function
 		End Select
 		Exit Function
@@ -697,12 +697,12 @@ Err_Handler:
 		
 Err_Handler: 
 		Select Case fngErrHandler(cnmMod, "fncgAddLeftOfDec")
-			Case 1 ' Continue
+			Case cngRepeatCommand
 				Err.Clear() : Resume
-			Case 2 ' Resume Next
+			Case cngNextCommand
 				Resume Next
 				Err.Clear()
-			Case 3 ' Exit
+			Case cngExitProc
 				Err.Clear() : Exit Function
 		End Select
 		Exit Function
@@ -766,12 +766,12 @@ Err_Handler:
 
 Err_Handler:
         Select Case fngErrHandler(cnmMod, "fncgCheckLimits")
-            Case 1 ' Continue
+            Case cngRepeatCommand
                 Err.Clear() : Resume
-            Case 2 ' Resume Next
+            Case cngNextCommand
                 Resume Next
                 Err.Clear()
-            Case 3 ' Exit
+            Case cngExitProc
                 Err.Clear() : Exit Function
         End Select
         Exit Function
@@ -794,12 +794,12 @@ Err_Handler:
 
 Err_Handler:
         Select Case fngErrHandler(cnmMod, "subgSavaLanguage")
-            Case 1 ' Continue
+            Case cngRepeatCommand
                 Err.Clear() : Resume
-            Case 2 ' Resume Next
+            Case cngNextCommand
                 Resume Next
                 Err.Clear()
-            Case 3 ' Exit
+            Case cngExitProc
                 Err.Clear() : Exit Sub
         End Select
         Exit Sub
@@ -826,12 +826,12 @@ Err_Handler:
 
 Err_Handler:
         Select Case fngErrHandler(cnmMod, "fncgGetLanguage")
-            Case 1 ' Continue
+            Case cngRepeatCommand
                 Err.Clear() : Resume
-            Case 2 ' Resume Next
+            Case cngNextCommand
                 Resume Next
                 Err.Clear()
-            Case 3 ' Exit
+            Case cngExitProc
                 Err.Clear() : Exit Function
         End Select
         Exit Function
@@ -874,12 +874,12 @@ Err_Handler:
 
 Err_Handler:
         Select Case fngErrHandler(cnmMod, "subgChangeLanguage")
-            Case 1 ' Continue
+            Case cngRepeatCommand
                 Err.Clear() : Resume
-            Case 2 ' Resume Next
+            Case cngNextCommand
                 Resume Next
                 Err.Clear()
-            Case 3 ' Exit
+            Case cngExitProc
                 Err.Clear() : Exit Sub
         End Select
         Exit Sub
@@ -909,12 +909,12 @@ Err_Handler:
 		
 Err_Handler: 
 		Select Case fngErrHandler(cnmMod, "subgMoveFirst")
-			Case 1 ' Continue
+			Case cngRepeatCommand
 				Err.Clear() : Resume
-			Case 2 ' Resume Next
+			Case cngNextCommand
 				Resume Next
 				Err.Clear()
-			Case 3 ' Exit
+			Case cngExitProc
 				Err.Clear() : Exit Sub
 		End Select
 		Exit Sub
@@ -957,12 +957,12 @@ Err_Handler:
 		
 Err_Handler: 
 		Select Case fngErrHandler(cnmMod, "subgMoveNext")
-			Case 1 ' Continue
+			Case cngRepeatCommand
 				Err.Clear() : Resume
-			Case 2 ' Resume Next
+			Case cngNextCommand
 				Resume Next
 				Err.Clear()
-			Case 3 ' Exit
+			Case cngExitProc
 				Err.Clear() : Exit Sub
 		End Select
 		Exit Sub

@@ -42,11 +42,11 @@ Module modDclFile
 
 Err_Handler:
 		Select Case fngErrHandler(cnmMod, "SaveDcl")
-			Case 1
+			Case cngRepeatCommand
 				Err.Clear() : Resume
-			Case 2
+			Case cngNextCommand
 				Resume Next
-			Case 3
+			Case cngExitProc
 				Err.Clear() : FileClose(vrlFileHandle) : Exit Sub
 		End Select
 	End Sub
@@ -112,11 +112,11 @@ Err_Handler:
 
 Err_Handler:
 		Select Case fngErrHandler(cnmMod, "LoadDcl")
-			Case 1
+			Case cngRepeatCommand
 				Err.Clear() : Resume
-			Case 2
+			Case cngNextCommand
 				Resume Next
-			Case 3
+			Case cngExitProc
 				Err.Clear() : FileClose(vrlFileHandle) : Exit Sub
 		End Select
 	End Sub

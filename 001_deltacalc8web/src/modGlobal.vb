@@ -144,13 +144,6 @@ Module modGlobal
 	Public vrgEndApp As Boolean
 
 	'*******************************************************************************
-	'* Answers of fngErrHandler, as the Case values beside them
-	'*******************************************************************************
-	Public Const enmNextRes As Short = 1
-	Public Const enmResNext As Short = 2
-	Public Const enmCancel As Short = 3
-
-	'*******************************************************************************
 	'* Opening files and addresses
 	'*******************************************************************************
 	' lpParameters and lpDirectory may be vbNullString: as plain strings Mono passes Nothing as NULL (a ByVal String is otherwise passed by reference and Mono fails on Nothing).

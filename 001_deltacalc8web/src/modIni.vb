@@ -41,11 +41,11 @@ Module modIni
 
 Err_Handler:
 		Select Case fngErrHandler(cnmMod, "LoadIni")
-			Case 1
+			Case cngRepeatCommand
 				Err.Clear() : Resume
-			Case 2
+			Case cngNextCommand
 				Resume Next
-			Case 3
+			Case cngExitProc
 				Err.Clear() : Exit Sub
 		End Select
 	End Sub
@@ -65,11 +65,11 @@ Err_Handler:
 
 Err_Handler:
 		Select Case fngErrHandler(cnmMod, "SaveIni")
-			Case 1
+			Case cngRepeatCommand
 				Err.Clear() : Resume
-			Case 2
+			Case cngNextCommand
 				Resume Next
-			Case 3
+			Case cngExitProc
 				Err.Clear() : Exit Sub
 		End Select
 	End Sub

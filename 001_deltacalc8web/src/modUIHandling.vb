@@ -109,15 +109,16 @@ Module modUIHandling
 
 fngErrHandle:
 
-        ' 1 repeats the failing statement, 2 continues after it, and 3 leaves the sub. Any other
+        ' cngRepeatCommand repeats the failing statement, cngNextCommand continues after it, and
+        ' cngExitProc leaves the sub. Any other
         ' result falls through and also leaves the sub.
         Select Case fngErrHandler(cnmMod, "LoadResstrings")
-            Case 1 'retry
+            Case cngRepeatCommand
                 Err.Clear()
                 Resume
-            Case 2 'ignore
+            Case cngNextCommand
                 Resume Next
-            Case 3 'abort
+            Case cngExitProc
                 Err.Clear()
                 On Error GoTo 0
                 Exit Sub
@@ -184,12 +185,12 @@ fngErrHandle:
 
 fngErrHandle:
         Select Case fngErrHandler(cnmMod, "LoadMenuRestrings")
-            Case 1 'retry
+            Case cngRepeatCommand
                 Err.Clear()
                 Resume
-            Case 2 'ignore
+            Case cngNextCommand
                 Resume Next
-            Case 3 'abort
+            Case cngExitProc
                 Err.Clear()
                 On Error GoTo 0
                 Exit Sub
@@ -352,12 +353,12 @@ fngErrHandle:
 
 fngErrHandle:
         Select Case fngErrHandler(cnmMod, "ReloadUIItems")
-            Case 1 'retry
+            Case cngRepeatCommand
                 Err.Clear()
                 Resume
-            Case 2 'ignore
+            Case cngNextCommand
                 Resume Next
-            Case 3 'abort
+            Case cngExitProc
                 Err.Clear()
                 On Error GoTo 0
                 Exit Sub
