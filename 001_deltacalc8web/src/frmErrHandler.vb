@@ -145,9 +145,8 @@ Public Class frmErrHandler
         pErrMail = pErrMail & "%0D%0AError line: " & Err.Erl & "%0D%0A"
         pErrMail = pErrMail & "Error source: " & Uri.EscapeDataString(Err.Source) & "%0D%0A"
 
-        ' Opening a mailto address hands it to the default mail program. The last argument 1 shows
-        ' its window normally.
-        ShellExecute(Me.Handle.ToInt32, "Open", pErrMail, vbNullString, vbNullString, 1)
+        ' Opening a mailto address hands it to the default mail program.
+        ShellExecute(Me.Handle.ToInt32, "Open", pErrMail, vbNullString, vbNullString, SW_SHOWNORMAL)
     End Sub
 
     Private Sub cmdSaveErr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSaveErr.Click
@@ -200,6 +199,6 @@ Public Class frmErrHandler
         My.Computer.Clipboard.Clear()
         My.Computer.Clipboard.SetText(pErrRep)
 
-        ShellExecute(Me.Handle.ToInt32, "Open", ErrRepWWW, "", "", vbNormalFocus)
+        ShellExecute(Me.Handle.ToInt32, "Open", ErrRepWWW, "", "", SW_SHOWNORMAL)
     End Sub
 End Class

@@ -752,7 +752,7 @@ perr:
                 btnGetValues.Enabled = True
             Else
                 ' The message key is "str" followed by vrgLangOffset + 1844. For example, an
-                ' offset of 2000 reads "str3844".
+                ' offset of 10000 reads "str11844".
                 MsgBox(My.Resources.ResourceManager.GetString("str" & CStr(vrgLangOffset + 1844)))
                 ' Without a connection the list takes over: Option1's handler sets its fields, and
                 ' the lookup's field changes below are skipped.

@@ -34,11 +34,11 @@ Partial Public Class frmMain
 		subgInitControls()
 		' An offset of 0 means German and 10000 means English. Any other value also checks the
 		' English menu item.
-		If vrgLangOffset = 0 Then
+		If vrgLangOffset = cngGerLanguage Then
 			mnuGerman.Checked = True
 			mnuEnglish.Checked = False
 		Else
-			If vrgLangOffset = 10000 Then
+			If vrgLangOffset = cngEngLanguage Then
 				mnuGerman.Checked = False
 				mnuEnglish.Checked = True
 
@@ -186,8 +186,7 @@ Partial Public Class frmMain
 				' The flag is cleared once the user has been asked, so the prompt is not shown
 				' again.
 				vrgNewVersionExists = False  ' Update only one time
-				' A result of 6 is the Yes button of a YesNo message box.
-				If MsgBoxRes = 6 Then
+				If MsgBoxRes = MsgBoxResult.Yes Then
 					ShellExecute(Me.Handle.ToInt32, "Open", "http://" & vrgNewVersionLocation, "", "", SW_SHOWNORMAL)
 				End If
 			End If
@@ -332,8 +331,8 @@ errHandler:
 		If vrgUseErrHandle = True Then On Error GoTo errHandler
 
 		' Selecting the active language again does nothing, so the texts are not reloaded.
-		If vrgLangOffset = 10000 Then Exit Sub
-		vrgLangOffset = 10000
+		If vrgLangOffset = cngEngLanguage Then Exit Sub
+		vrgLangOffset = cngEngLanguage
 		Call subgChangeLanguage(Me, MainMenu1)
 
 		On Error GoTo 0
@@ -417,8 +416,8 @@ errHandler:
 	Public Sub mnuGerman_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuGerman.Click
 		If vrgUseErrHandle = True Then On Error GoTo errHandler
 
-		If vrgLangOffset = 0 Then Exit Sub
-		vrgLangOffset = 0
+		If vrgLangOffset = cngGerLanguage Then Exit Sub
+		vrgLangOffset = cngGerLanguage
 		Call subgChangeLanguage(Me, MainMenu1)
 
 		On Error GoTo 0
@@ -644,7 +643,7 @@ errHandler:
 				' change with the language.
 				Label8.Text = "kg/Nm³"
 				' 03.03.2009
-				Label1.Text = My.Resources.ResourceManager.GetString("str" & vrgLangOffset + 106 + 945)
+				Label1.Text = My.Resources.ResourceManager.GetString("str" & vrgLangOffset + 1051)
 
 				Combo1.Enabled = False
 				' Color für Combo deaktivieren

@@ -330,29 +330,18 @@ Partial Public Class frmMain
         vrgNewVersionExists = fncgCheckForVersion()
 
         Dim VRLCResult As Integer
-        Dim vrlcHandle As IntPtr
-        Dim vrlcOpen As String
-        Dim vrlcFile As String
-        Dim vrlcParam1 As String
-        Dim vrlcParam2 As String
 
         If vrgNewVersionExists = True Then
             ' The resource key is built as "str" plus the offset plus 1841 or 1842. The + binds
-            ' before the &, so an offset of 1000 gives "str2841" for the text and "str2842" for
+            ' before the &, so an offset of 10000 gives "str11841" for the text and "str11842" for
             ' the caption.
             VRLCResult = MsgBox(My.Resources.ResourceManager.GetString("str" & vrgLangOffset + 1841), vbYesNo, My.Resources.ResourceManager.GetString("str" & vrgLangOffset + 1842))
             ' The flag is cleared so the prompt is not shown again until a later check sets it.
             vrgNewVersionExists = False
 
             If VRLCResult = vbYes Then
-                vrlcHandle = Me.Handle
-                vrlcOpen = "Open"
-                vrlcFile = "http://" & vrgNewVersionLocation
-                vrlcParam1 = ""
-                vrlcParam2 = ""
-                ' The "Open" verb on a URL hands it to the default browser. The value 1 shows that
-                ' window normally.
-                ShellExecute(vrlcHandle.ToInt32, vrlcOpen, vrlcFile, vrlcParam1, vrlcParam2, 1)
+                ' The "Open" verb on a URL hands it to the default browser.
+                ShellExecute(Me.Handle.ToInt32, "Open", "http://" & vrgNewVersionLocation, "", "", SW_SHOWNORMAL)
             End If
         End If
         '============================================================================================================================

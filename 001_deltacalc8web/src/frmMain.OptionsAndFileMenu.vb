@@ -583,7 +583,7 @@ End Sub
         Text8.Text = ""
         Text22.Text = ""
         Text9.Text = ""
-        Check2.CheckState = 0
+        Check2.CheckState = CheckState.Unchecked
         Text10.Text = ""
         Text11.Text = ""
         Text15.Text = "1,0000"
@@ -599,12 +599,12 @@ End Sub
         Text18.Text = ""
         Combo8.SelectedIndex = 0
         Text19.Text = ""
-        Check1.CheckState = 0
+        Check1.CheckState = CheckState.Unchecked
         Text20.Text = ""
         Text21.Text = ""
         Combo10.SelectedIndex = 0
         Text37.Text = ""
-        Check4.CheckState = 0
+        Check4.CheckState = CheckState.Unchecked
 
         ' Check4 and Option19 are usable only when CheckRegister is True.
         If CheckRegister = True Then
@@ -652,7 +652,7 @@ End Sub
         Option14.Checked = 1
         Option11.Checked = 0
         Option12.Checked = 0
-        Check3.CheckState = 0
+        Check3.CheckState = CheckState.Unchecked
 
         Option7.Checked = 1
 

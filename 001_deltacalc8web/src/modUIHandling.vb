@@ -54,7 +54,7 @@ Module modUIHandling
                     ctl.Font = fntForm
                     If Val(ctl.Tag) Then
                         ' The key is "str" plus the language offset plus the Tag. With an offset
-                        ' of 2000 and a Tag of "12", the key is "str2012".
+                        ' of 10000 and a Tag of "1012", the key is "str11012".
                         ctl.Text = My.Resources.ResourceManager.GetString("str" & (vrgLangOffset + Val(ctl.Tag)))
                     End If
                 Case "MenuStrip"
