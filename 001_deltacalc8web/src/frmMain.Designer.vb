@@ -67,7 +67,7 @@ Partial Class frmMain
     Public WithEvents Label66 As System.Windows.Forms.Label
     Public WithEvents lblDensityResult As System.Windows.Forms.Label
     Public WithEvents Label68 As System.Windows.Forms.Label
-    Public WithEvents lblVviscosityResult As System.Windows.Forms.Label
+    Public WithEvents lblViscosityResult As System.Windows.Forms.Label
     Public WithEvents Label70 As System.Windows.Forms.Label
     Public WithEvents Option4 As System.Windows.Forms.RadioButton
     Public WithEvents Text30 As System.Windows.Forms.TextBox

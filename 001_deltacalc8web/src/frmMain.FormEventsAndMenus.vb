@@ -179,7 +179,7 @@ Partial Public Class frmMain
 
 		' 02.09.2013 Check for new Version
 		If versionAutoCheck = True Then
-			ToolStripMenuItem4.Checked = True
+			mnuUpdateAutoCheck.Checked = True
 			vrgNewVersionExists = fncgCheckForVersion()
 			If vrgNewVersionExists Then
 				MsgBoxRes = MsgBox(My.Resources.ResourceManager.GetString("str" & vrgLangOffset + 1841), MsgBoxStyle.YesNo, My.Resources.ResourceManager.GetString("str" & vrgLangOffset + 1842))
@@ -191,7 +191,7 @@ Partial Public Class frmMain
 				End If
 			End If
 		Else
-			ToolStripMenuItem4.Checked = False
+			mnuUpdateAutoCheck.Checked = False
 		End If
 
 		sFile = ""

@@ -47,9 +47,9 @@ Partial Class frmMain
         Me.mnuHelpApp = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuFilebar5 = New System.Windows.Forms.ToolStripSeparator()
         Me.mnuHelpAbout = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuUpdate = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuUpdateCheckNow = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuUpdateAutoCheck = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuLoadFile = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuLoadPDF = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuLoadJPG = New System.Windows.Forms.ToolStripMenuItem()
@@ -89,7 +89,7 @@ Partial Class frmMain
         Me.Label66 = New System.Windows.Forms.Label()
         Me.lblDensityResult = New System.Windows.Forms.Label()
         Me.Label68 = New System.Windows.Forms.Label()
-        Me.lblVviscosityResult = New System.Windows.Forms.Label()
+        Me.lblViscosityResult = New System.Windows.Forms.Label()
         Me.Label70 = New System.Windows.Forms.Label()
         Me.Option4 = New System.Windows.Forms.RadioButton()
         Me.Text30 = New System.Windows.Forms.TextBox()
@@ -811,7 +811,7 @@ Partial Class frmMain
         '
         'mnuHelp
         '
-        Me.mnuHelp.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuHelpApp, Me.mnuFilebar5, Me.mnuHelpAbout, Me.ToolStripMenuItem2})
+        Me.mnuHelp.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuHelpApp, Me.mnuFilebar5, Me.mnuHelpAbout, Me.mnuUpdate})
         Me.mnuHelp.Name = "mnuHelp"
         Me.mnuHelp.Size = New System.Drawing.Size(43, 20)
         Me.mnuHelp.Tag = "1008"
@@ -836,29 +836,29 @@ Partial Class frmMain
         Me.mnuHelpAbout.Tag = "1009"
         Me.mnuHelpAbout.Text = "1009"
         '
-        'ToolStripMenuItem2
+        'mnuUpdate
         '
-        Me.ToolStripMenuItem2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem3, Me.ToolStripMenuItem4})
-        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
-        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(98, 22)
-        Me.ToolStripMenuItem2.Tag = "1849"
-        Me.ToolStripMenuItem2.Text = "1849"
+        Me.mnuUpdate.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuUpdateCheckNow, Me.mnuUpdateAutoCheck})
+        Me.mnuUpdate.Name = "mnuUpdate"
+        Me.mnuUpdate.Size = New System.Drawing.Size(98, 22)
+        Me.mnuUpdate.Tag = "1849"
+        Me.mnuUpdate.Text = "1849"
         '
-        'ToolStripMenuItem3
+        'mnuUpdateCheckNow
         '
-        Me.ToolStripMenuItem3.Checked = True
-        Me.ToolStripMenuItem3.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.ToolStripMenuItem3.Name = "ToolStripMenuItem3"
-        Me.ToolStripMenuItem3.Size = New System.Drawing.Size(98, 22)
-        Me.ToolStripMenuItem3.Tag = "1850"
-        Me.ToolStripMenuItem3.Text = "1850"
+        Me.mnuUpdateCheckNow.Checked = True
+        Me.mnuUpdateCheckNow.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.mnuUpdateCheckNow.Name = "mnuUpdateCheckNow"
+        Me.mnuUpdateCheckNow.Size = New System.Drawing.Size(98, 22)
+        Me.mnuUpdateCheckNow.Tag = "1850"
+        Me.mnuUpdateCheckNow.Text = "1850"
         '
-        'ToolStripMenuItem4
+        'mnuUpdateAutoCheck
         '
-        Me.ToolStripMenuItem4.Name = "ToolStripMenuItem4"
-        Me.ToolStripMenuItem4.Size = New System.Drawing.Size(98, 22)
-        Me.ToolStripMenuItem4.Tag = "1851"
-        Me.ToolStripMenuItem4.Text = "1851"
+        Me.mnuUpdateAutoCheck.Name = "mnuUpdateAutoCheck"
+        Me.mnuUpdateAutoCheck.Size = New System.Drawing.Size(98, 22)
+        Me.mnuUpdateAutoCheck.Tag = "1851"
+        Me.mnuUpdateAutoCheck.Text = "1851"
         '
         'mnuLoadFile
         '
@@ -931,7 +931,7 @@ Partial Class frmMain
         Me._SSTab1_TabPage0.Controls.Add(Me.Label66)
         Me._SSTab1_TabPage0.Controls.Add(Me.lblDensityResult)
         Me._SSTab1_TabPage0.Controls.Add(Me.Label68)
-        Me._SSTab1_TabPage0.Controls.Add(Me.lblVviscosityResult)
+        Me._SSTab1_TabPage0.Controls.Add(Me.lblViscosityResult)
         Me._SSTab1_TabPage0.Controls.Add(Me.Label70)
         Me._SSTab1_TabPage0.Controls.Add(Me.Option4)
         Me._SSTab1_TabPage0.Controls.Add(Me.Text30)

@@ -211,17 +211,17 @@ Partial Class frmMain
         Me.Label68.TabIndex = 180
         Me.Label68.Text = "kg/m³"
         '
-        'lblVviscosityResult
+        'lblViscosityResult
         '
-        Me.lblVviscosityResult.BackColor = System.Drawing.SystemColors.Control
-        Me.lblVviscosityResult.Cursor = System.Windows.Forms.Cursors.Default
-        Me.lblVviscosityResult.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.lblVviscosityResult.Location = New System.Drawing.Point(421, 373)
-        Me.lblVviscosityResult.Name = "lblVviscosityResult"
-        Me.lblVviscosityResult.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.lblVviscosityResult.Size = New System.Drawing.Size(81, 17)
-        Me.lblVviscosityResult.TabIndex = 181
-        Me.lblVviscosityResult.Text = "0"
+        Me.lblViscosityResult.BackColor = System.Drawing.SystemColors.Control
+        Me.lblViscosityResult.Cursor = System.Windows.Forms.Cursors.Default
+        Me.lblViscosityResult.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.lblViscosityResult.Location = New System.Drawing.Point(421, 373)
+        Me.lblViscosityResult.Name = "lblViscosityResult"
+        Me.lblViscosityResult.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.lblViscosityResult.Size = New System.Drawing.Size(81, 17)
+        Me.lblViscosityResult.TabIndex = 181
+        Me.lblViscosityResult.Text = "0"
         '
         'Label70
         '

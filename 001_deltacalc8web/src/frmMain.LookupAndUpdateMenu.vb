@@ -46,7 +46,7 @@ Partial Public Class frmMain
 
         lblDensityResult.Text = "***"
         lblBlankDensity.Text = "***"
-        lblVviscosityResult.Text = "***"
+        lblViscosityResult.Text = "***"
         lblError.Text = "Determine values - please wait"
         ' Global results are zeroed and the error flag is set before validation. An early exit
         ' therefore leaves zeros and an error text rather than the values from the previous run.
@@ -178,14 +178,14 @@ Partial Public Class frmMain
 
                             End If
                             If vrlcDTClass.VISCOSITY_ERROR = False Then
-                                lblVviscosityResult.Text = vrlcDTClass.getViscosityResult
+                                lblViscosityResult.Text = vrlcDTClass.getViscosityResult
                                 vrgViscosityResult = vrlcDTClass.getViscosityResult
                                 If vrgDetermineError = False Then lblError.Text = "No Error"
                                 ' Forcing the count to 4 ends the polling loop as soon as
                                 ' viscosity has been attempted, whether it succeeded or not.
                                 vrlcSamples = 4
                             Else
-                                lblVviscosityResult.Text = "***"
+                                lblViscosityResult.Text = "***"
                                 vrgViscosityResult = 0
                                 lblError.Text = "Error getting viscosity!"
                                 CalcDetermineError = "Error getting viscosity! Assume viscosity."
@@ -220,12 +220,12 @@ Partial Public Class frmMain
                                 vrgDetermineError = True
                             End If
                             If vrlcDTClass.VISCOSITY_ERROR = False Then
-                                lblVviscosityResult.Text = vrlcDTClass.getViscosityResult
+                                lblViscosityResult.Text = vrlcDTClass.getViscosityResult
                                 vrgViscosityResult = vrlcDTClass.getViscosityResult
                                 If vrgDetermineError = False Then lblError.Text = "No Error"
                                 vrlcSamples = 4
                             Else
-                                lblVviscosityResult.Text = "***"
+                                lblViscosityResult.Text = "***"
                                 vrgViscosityResult = 0
                                 lblError.Text = "Error getting viscosity!"
                                 CalcDetermineError = "Error getting viscosity! Assume viscosity."
@@ -267,12 +267,12 @@ Partial Public Class frmMain
                                 vrgDetermineError = True
                             End If
                             If vrlcDTClass.VISCOSITY_ERROR = False Then
-                                lblVviscosityResult.Text = vrlcDTClass.getViscosityResult
+                                lblViscosityResult.Text = vrlcDTClass.getViscosityResult
                                 vrgViscosityResult = vrlcDTClass.getViscosityResult
                                 If vrgDetermineError = False Then lblError.Text = "No Error"
                                 vrlcSamples = 4
                             Else
-                                lblVviscosityResult.Text = "***"
+                                lblViscosityResult.Text = "***"
                                 vrgViscosityResult = 0
                                 lblError.Text = "Error getting viscosity!"
                                 CalcDetermineError = "Error getting viscosity! Assume viscosity."
@@ -308,23 +308,23 @@ Partial Public Class frmMain
         vrlcDTClass = Nothing
 
     End Sub
-    Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
+    Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuUpdateAutoCheck.Click
 
         ' Each toggle writes the new setting straight away, so the menu check mark and the saved
         ' value stay in step.
-        If ToolStripMenuItem4.Checked = True Then
+        If mnuUpdateAutoCheck.Checked = True Then
             versionAutoCheck = False
-            ToolStripMenuItem4.Checked = False
+            mnuUpdateAutoCheck.Checked = False
             saveAutoCheckSettings()
 
         Else
             versionAutoCheck = True
-            ToolStripMenuItem4.Checked = True
+            mnuUpdateAutoCheck.Checked = True
             saveAutoCheckSettings()
 
         End If
     End Sub
-    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
+    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuUpdateCheckNow.Click
         ' The version check runs on the UI thread, and the form waits for it to finish before any
         ' prompt appears.
         vrgNewVersionExists = fncgCheckForVersion()

@@ -139,9 +139,9 @@ Partial Public Class frmMain
     Friend WithEvents txtStandardCalcTemp As System.Windows.Forms.TextBox
     Friend WithEvents Label69 As System.Windows.Forms.Label
     Friend WithEvents Label73 As System.Windows.Forms.Label
-    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuUpdate As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuUpdateCheckNow As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuUpdateAutoCheck As System.Windows.Forms.ToolStripMenuItem
 
 #Region "Instance"
     ''' <summary>
