@@ -24,12 +24,12 @@ Public Class frmErrHandler
     ''' Created on first access and reused on later accesses, so every caller shares one dialog; a
     ''' closed and disposed one is replaced by a new one.
     ''' </summary>
-    Public Shared e_DefInstance As frmErrHandler
+    Public Shared m_DefInstance As frmErrHandler
 
     Public Shared ReadOnly Property DefInstance() As frmErrHandler
         Get
-            If e_DefInstance Is Nothing OrElse e_DefInstance.IsDisposed Then e_DefInstance = New frmErrHandler()
-            Return e_DefInstance
+            If m_DefInstance Is Nothing OrElse m_DefInstance.IsDisposed Then m_DefInstance = New frmErrHandler()
+            Return m_DefInstance
         End Get
     End Property
 
@@ -135,7 +135,7 @@ Public Class frmErrHandler
         e.HasMorePages = False
     End Sub
 
-    Private Sub cmdEMailErr_Click(ByVal sender As System.Object, ByVal eventSender As System.EventArgs) Handles cmdEMailErr.Click
+    Private Sub cmdEMailErr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEMailErr.Click
         Dim pErrMail As String
 
         pErrMail = "mailto:" & ErrRepEMail & "?cc= &bcc= &subject=Deltacalc8web - Error Reporting &body="

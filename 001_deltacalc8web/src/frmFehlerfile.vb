@@ -12,9 +12,7 @@ Friend Class frmFehlerfile
 	
 	Private Sub frmFehlerfile_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		
-		Dim hForm As System.Windows.Forms.Form
-		hForm = Me
-		Call LoadResstrings(hForm)
+		Call LoadResstrings(Me)
 		' Replaces the designer placeholder text "RichTextBox1" with the current error report each
 		' time the form loads.
 		RichTextBox1.Text = fehlerfile

@@ -25,7 +25,7 @@ Partial Public Class frmMain
     Private Sub Check1_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check1.CheckStateChanged
         ' The local handler is active only when vrgUseErrHandle is set. Otherwise errors go to the
         ' caller.
-        If vrgUseErrHandle Then On Error GoTo L0
+        If vrgUseErrHandle Then On Error GoTo errHandler
         If Check1.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text19.Enabled = True
             ' SystemColors.Window and SystemColors.Control are the window background and the
@@ -61,7 +61,7 @@ Partial Public Class frmMain
 
         On Error GoTo 0
         Exit Sub
-L0:
+errHandler:
         ' fngErrHandler picks the recovery. cngNextCommand carries on after the failing statement, and
         ' cngExitProc leaves the handler.
         Select Case fngErrHandler(cnmMod, "Check1_CheckStateChanged")
@@ -81,7 +81,7 @@ L0:
     End Sub
 
     Private Sub Check2_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check2.CheckStateChanged
-        If vrgUseErrHandle Then On Error GoTo L0
+        If vrgUseErrHandle Then On Error GoTo errHandler
         ' Each property is set in its own test, but the result is the same as the grouped form in
         ' Check1.
         If Check2.CheckState = System.Windows.Forms.CheckState.Checked Then
@@ -105,7 +105,7 @@ L0:
 
         On Error GoTo 0
         Exit Sub
-L0:
+errHandler:
         Select Case fngErrHandler(cnmMod, "Check2_CheckStateChanged")
             Case cngRepeatCommand
                 Err.Clear()
@@ -123,7 +123,7 @@ L0:
     End Sub
 
     Private Sub Check4_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check4.CheckStateChanged
-        If vrgUseErrHandle Then On Error GoTo L0
+        If vrgUseErrHandle Then On Error GoTo errHandler
         If Check4.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text37.Enabled = True
             Text37.BackColor = System.Drawing.SystemColors.Window
@@ -143,7 +143,7 @@ L0:
 
         On Error GoTo 0
         Exit Sub
-L0:
+errHandler:
         Select Case fngErrHandler(cnmMod, "Check4_CheckStateChanged")
             Case cngRepeatCommand
                 Err.Clear()
@@ -166,7 +166,7 @@ L0:
 	''' on which combo changed. Index 0 of each combo counts as "nothing chosen".
 	''' </summary>
 	Private Sub cmbConfField_SelectedIndexChanged(ByVal index As Short)
-		If vrgUseErrHandle Then On Error GoTo L2
+		If vrgUseErrHandle Then On Error GoTo errHandler
         Dim k As Short
 		Dim blnTestMandatory As Boolean
 		
@@ -267,7 +267,7 @@ L0:
 		
 		On Error GoTo 0
 		Exit Sub
-L2: 
+errHandler: 
 		Select Case fngErrHandler(cnmMod, "cmbConfField_SelectedIndexChanged")
 			Case cngRepeatCommand
 				Err.Clear()
@@ -286,7 +286,7 @@ L2:
 	End Sub
 	
 	Private Sub cmdCopyKey_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCopyKey.Click
-		If vrgUseErrHandle Then On Error GoTo L0
+		If vrgUseErrHandle Then On Error GoTo errHandler
 		
 		My.Computer.Clipboard.Clear()
 		' The type info and the code are joined with no separator.
@@ -294,7 +294,7 @@ L2:
 		
 		On Error GoTo 0
 		Exit Sub
-L0: 
+errHandler: 
 		Select Case fngErrHandler(cnmMod, "cmdCopyKey_Click")
 			Case cngRepeatCommand
 				Err.Clear()
@@ -313,7 +313,7 @@ L0:
 	End Sub
 	
 	Private Sub cmdJPGShow_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdJPGShow.Click
-		If vrgUseErrHandle Then On Error GoTo L0
+		If vrgUseErrHandle Then On Error GoTo errHandler
 		
 		' Checked first so a missing drawing gives a message naming the file instead of a silent
 		' shell failure.
@@ -327,7 +327,7 @@ L0:
 		
 		On Error GoTo 0
 		Exit Sub
-L0: 
+errHandler: 
 		Select Case fngErrHandler(cnmMod, "cmdJPGShow_Click")
 			Case cngRepeatCommand
 				Err.Clear()

@@ -33,7 +33,7 @@ Partial Public Class frmMain
     Private Sub cmdPDFShow_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPDFShow.Click
         ' The handler is armed only when vrgUseErrHandle is set. Otherwise a run-time error
         ' propagates to the caller as usual.
-        If vrgUseErrHandle Then On Error GoTo L0
+        If vrgUseErrHandle Then On Error GoTo errHandler
         ' Checked first, so a missing file gets a message that names its path.
         If vrgFileSys.FileExists(vrgPDFFile) Then
             ShellExecute(Me.Handle.ToInt32, "Open", vrgPDFFile, "", "", SW_SHOWNORMAL)
@@ -42,7 +42,7 @@ Partial Public Class frmMain
         End If
         On Error GoTo 0
         Exit Sub
-L0:
+errHandler:
         ' The result of fngErrHandler picks the recovery. cngNextCommand continues with the statement
         ' after the one that failed, and cngExitProc leaves the sub. Any other value falls through
         ' to the end of the sub.
@@ -71,7 +71,7 @@ L0:
     ''' pairs. Frame2 is hidden only for index 1.
     ''' </summary>
     Private Sub Combo2_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Combo2.SelectedIndexChanged
-        If vrgUseErrHandle Then On Error GoTo L0
+        If vrgUseErrHandle Then On Error GoTo errHandler
         ' While vrgInit is set, the selection may change without any field being rearranged or the
         ' sensor configuration being reloaded.
         If vrgInit Then Exit Sub
@@ -154,7 +154,7 @@ L0:
         Me.Label29.Text = My.Resources.ResourceManager.GetString("str" & CStr(vrgLangOffset + 1530 + Combo2.SelectedIndex))
         On Error GoTo 0
         Exit Sub
-L0:
+errHandler:
         ' Same recovery codes as in cmdPDFShow_Click.
         Select Case fngErrHandler(cnmMod, "Combo2_SelectedIndexChanged")
             Case cngRepeatCommand
@@ -177,7 +177,7 @@ L0:
     ''' chosen in Combo4. Nothing is changed unless Option6 is checked.
     ''' </summary>
     Private Sub Combo3_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Combo3.SelectedIndexChanged
-        If vrgUseErrHandle Then On Error GoTo L0
+        If vrgUseErrHandle Then On Error GoTo errHandler
         If Option6.Checked = True Then
             ' Within a row, the inner diameter plus twice the wall thickness gives the same
             ' outside diameter in every column. Row 0 gives 13.6 + 2 × 1.8 = 17.2 and 13.2 + 2 ×
@@ -624,7 +624,7 @@ L0:
         End If
         On Error GoTo 0
         Exit Sub
-L0:
+errHandler:
         ' Same recovery codes as in cmdPDFShow_Click.
         Select Case fngErrHandler(cnmMod, "Combo3_SelectedIndexChanged")
             Case cngRepeatCommand

@@ -226,13 +226,13 @@ ERROR_HANDLER:
         If vrgUseErrHandle = True Then On Error GoTo ERROR_HANDLER
         Dim scrollValue As Short = CShort(VScrollBar1.Value)
 
-        Dim approxPael As Short
+        Dim scrollOffset As Short
         ' The right side is the highest Value a user can reach by scrolling. At that point 27 more
         ' pixels are added so the last row is fully shown.
         If scrollValue = (VScrollBar1.Maximum - VScrollBar1.LargeChange + 1) Then
-            approxPael = CShort(VScrollBar1.Value + 27)
+            scrollOffset = CShort(VScrollBar1.Value + 27)
         Else
-            approxPael = scrollValue
+            scrollOffset = scrollValue
         End If
 
         Dim lngCounter As Short
@@ -243,9 +243,9 @@ ERROR_HANDLER:
             ' Rows are 27 px apart and move up by the offset. With an offset of 54, row 3 sits at
             ' 81 - 54 = 27. The arithmetic is forced into Short, so more than about 1200 rows
             ' overflows.
-            cmbConfField(lngCounter).Top = CInt(CShort(CShort(lngCounter * 27) - approxPael))
-            txtValueEntry(lngCounter).Top = CInt(CShort(CShort(lngCounter * 27) - approxPael))
-            lblEntryInfo(lngCounter).Top = CInt(CShort(CShort(lngCounter * 27) - approxPael))
+            cmbConfField(lngCounter).Top = CInt(CShort(CShort(lngCounter * 27) - scrollOffset))
+            txtValueEntry(lngCounter).Top = CInt(CShort(CShort(lngCounter * 27) - scrollOffset))
+            lblEntryInfo(lngCounter).Top = CInt(CShort(CShort(lngCounter * 27) - scrollOffset))
         Next lngCounter
 
         Exit Sub
@@ -551,7 +551,6 @@ End Sub
 
     Public Sub ResetOberflaeche()
         If vrgUseErrHandle = True Then On Error GoTo ERROR_HANDLER
-        Dim now1 As String
 
         ' Under Option Strict Off, 1 and 0 convert to True and False. Checking a radio button
         ' raises its CheckedChanged handler, so these assignments also rearrange the enabled
@@ -640,8 +639,7 @@ End Sub
 
         ' Keeps at most the first 16 characters of the current date and time in general format.
         ' How much of the time survives depends on the culture's layout.
-        now1 = Mid(Format(Now, ""), 1, 16)
-        Text36.Text = now1
+        Text36.Text = Mid(Format(Now, ""), 1, 16)
 
 
         Combo5.SelectedIndex = 0

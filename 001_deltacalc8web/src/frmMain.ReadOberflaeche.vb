@@ -6,7 +6,7 @@ Partial Public Class frmMain
     Public Sub ReadOberflaeche()
         Dim strValue As String
         If vrgUseErrHandle Then
-            On Error GoTo L0
+            On Error GoTo errHandler
         End If
 
         ' The message list is rebuilt on every call, so messages from an earlier read do not carry
@@ -23,7 +23,7 @@ Partial Public Class frmMain
         CalcNormDichteTempUsed = Val(txtStandardCalcTemp.Text)
         DetermineMedium = cmbMedium.SelectedIndex
         ' A selection is required here. With none, SelectedItem is Nothing and ToString raises an
-        ' error, which goes to L0 only when vrgUseErrHandle is set.
+        ' error, which goes to errHandler only when vrgUseErrHandle is set.
         MediumMediumsNameDetermine = cmbMedium.SelectedItem.ToString
 
         dpelementGegenlager = 0
@@ -284,7 +284,7 @@ Partial Public Class frmMain
         End If
         On Error GoTo 0
         Exit Sub
-L0:
+errHandler:
         ' cngRepeatCommand retries the failing statement, cngNextCommand continues with the statement
         ' after it, and cngExitProc leaves the sub. Any other result falls through to the end of the sub.
         Select Case fngErrHandler(cnmMod, "ReadOberflaeche")
@@ -306,7 +306,7 @@ L0:
     
     Private Sub txtValueEntry_TextChanged(ByVal Index As Short)
         If vrgUseErrHandle Then
-            On Error GoTo L0
+            On Error GoTo errHandler
         End If
 
         ' Changes made while vrgInit is True are ignored, so filling the fields during setup does
@@ -322,7 +322,7 @@ L0:
         End If
         On Error GoTo 0
         Exit Sub
-L0:
+errHandler:
         Select Case fngErrHandler(cnmMod, "txtValueEntry_TextChanged")
             Case cngRepeatCommand
                 err.Clear()
@@ -341,14 +341,14 @@ L0:
 
     Private Sub txtValueEntry_Leave(ByVal Index As Short)
         If vrgUseErrHandle Then
-            On Error GoTo L0
+            On Error GoTo errHandler
         End If
 
         ' The result is discarded, and the call runs only for its own effects.
         Call fncgCheckLimits(Index, txtValueEntry(Index), False)
         On Error GoTo 0
         Exit Sub
-L0:
+errHandler:
         Select Case fngErrHandler(cnmMod, "txtValueEntry_Leave")
             Case cngRepeatCommand
                 err.Clear()
@@ -374,7 +374,7 @@ L0:
         Dim fn_zubehoer As String = ""
         Dim lstInit As Short
         If vrgUseErrHandle Then
-            On Error GoTo L0
+            On Error GoTo errHandler
         End If
 
         fn_druckstufe = ""
@@ -488,7 +488,7 @@ L0:
         On Error GoTo 0
         Exit Sub
 
-L0:
+errHandler:
         Select Case fngErrHandler(cnmMod, "sublCompileDrawingFileName")
             Case cngRepeatCommand
                 err.Clear()

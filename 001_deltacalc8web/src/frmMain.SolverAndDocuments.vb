@@ -18,7 +18,7 @@ Partial Public Class frmMain
     ''' loop runs one pass of calculations and leaves.
     ''' </summary>
     Private Sub Command3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command3.Click
-        If vrgUseErrHandle Then On Error GoTo L0
+        If vrgUseErrHandle Then On Error GoTo errHandler
         
         Dim dpZaehler As Short
         dpZaehler = 0
@@ -97,7 +97,6 @@ Partial Public Class frmMain
             If dpelementPrimaerelementTyp = 1 Then dpelementOeffnungsdurchmesser = 11
             If dpelementPrimaerelementTyp = 2 Then dpelementInnendurchmesserA = 100
             If dpelementPrimaerelementTyp > 2 And dpelementPrimaerelementTyp < 9 Then dpelementInnendurchmesserA = 2500
-            If dpelementPrimaerelementTyp = 9 Then dpelementInnendurchmesserA = 11000
             If dpelementPrimaerelementTyp = 9 Then dpelementInnendurchmesserA = dpelementSondenbreite * 1000
             If dpelementPrimaerelementTyp > 9 Then dpelementOeffnungsdurchmesser = dpelementInnendurchmesserA * 0.8
         End If
@@ -282,7 +281,7 @@ Partial Public Class frmMain
         'Error-handling:
         On Error GoTo 0
         Exit Sub
-L0:     '
+errHandler:     '
         ' This is reached only when vrgUseErrHandle is True; otherwise errors go up to the caller.
         ' fngErrHandler returns cngRepeatCommand to retry the failing statement, cngNextCommand to
         ' continue after it and cngExitProc to end the handler.
@@ -296,7 +295,7 @@ L0:     '
     End Sub
     
     Private Sub Command4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command4.Click
-        If vrgUseErrHandle Then On Error GoTo L0
+        If vrgUseErrHandle Then On Error GoTo errHandler
         
         ' ShellExecute opens the file with the program associated with it; a missing file is
         ' reported with its full path.
@@ -311,7 +310,7 @@ L0:     '
         On Error GoTo 0
         Exit Sub
         '
-L0:     '
+errHandler:     '
 
         Select Case fngErrHandler(cnmMod, "Command4_Click")
             Case cngRepeatCommand : Err.Clear(): Resume
@@ -323,7 +322,7 @@ L0:     '
     End Sub
     
     Private Sub Command5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command5.Click
-        If vrgUseErrHandle Then On Error GoTo L0
+        If vrgUseErrHandle Then On Error GoTo errHandler
         
         If vrgFileSys.FileExists(My.Application.Info.DirectoryPath & "\docs\grundlagen.pdf") Then
             ShellExecute(Me.Handle.ToInt32, "Open", My.Application.Info.DirectoryPath & "\docs\grundlagen.pdf", "", "", SW_SHOWNORMAL)
@@ -336,7 +335,7 @@ L0:     '
         On Error GoTo 0
         Exit Sub
         '
-L0:     '
+errHandler:     '
 
         Select Case fngErrHandler(cnmMod, "Command5_Click")
             Case cngRepeatCommand : Err.Clear(): Resume
@@ -350,7 +349,7 @@ L0:     '
     
     Private Sub Command6_Click()
         
-        If vrgUseErrHandle Then On Error GoTo L0
+        If vrgUseErrHandle Then On Error GoTo errHandler
         
         ShellExecute(Me.Handle.ToInt32, "Open", "http://www.wolframalpha.com/input/?i=density+h2o+1+bar+0degc", "", "", SW_SHOWNORMAL)
         
@@ -359,7 +358,7 @@ L0:     '
         On Error GoTo 0
         Exit Sub
         '
-L0:     '
+errHandler:     '
 
         Select Case fngErrHandler(cnmMod, "Command6_Click")
             Case cngRepeatCommand : Err.Clear(): Resume
@@ -375,7 +374,7 @@ L0:     '
         ' The modifier keys sit above bit 16 of KeyData: Shift 0x10000 gives 1, Control 0x20000
         ' gives 2 and Alt 0x40000 gives 4.
         Dim Shift As Short = eventArgs.KeyData \ &H10000
-        If vrgUseErrHandle Then On Error GoTo L0
+        If vrgUseErrHandle Then On Error GoTo errHandler
         
         'Benutzerführung:
         If KeyCode = System.Windows.Forms.Keys.F1 Then
@@ -390,7 +389,7 @@ L0:     '
         '=====================================================================
         On Error GoTo 0
         Exit Sub
-L0:     '
+errHandler:     '
         
         Select Case fngErrHandler(cnmMod, "frmMain_KeyDown")
             Case cngRepeatCommand : Err.Clear(): Resume

@@ -9,9 +9,7 @@ Friend Class frmResult
 
 	''' <summary>Command1_Click calls Show on every Calc!, also while the window is open: refill it each time.</summary>
 	Public Shadows Sub Show()
-		Dim hForm As System.Windows.Forms.Form
-		hForm = Me
-		Call LoadResstrings(hForm)
+		Call LoadResstrings(Me)
 		Anzeigen()
 		MyBase.Show()
 		Me.Activate()

@@ -92,7 +92,7 @@ Module modCalcElement
 	End Function
 
 	Public Sub BerechneInnendurchmesser()
-		If vrgUseErrHandle Then On Error GoTo L0
+		If vrgUseErrHandle Then On Error GoTo errHandler
 		Dim dT As Double = flowdataTemperature - 20
 		Dim aRohr As Double = Tabelle(AlphaRohr, dpelementMaterialRohrleitung)
 		Dim aElem As Double = Tabelle(AlphaElement, dpelementMaterialPrimaerelement)
@@ -131,7 +131,7 @@ Module modCalcElement
 			GegenlagerAnzeigen()
 		End If
 		Exit Sub
-L0:
+errHandler:
 		Select Case fngErrHandler(cnmMod, "BerechneInnendurchmesser")
 			Case cngRepeatCommand : Err.Clear() : Resume
 			Case cngNextCommand : Resume Next
@@ -141,7 +141,7 @@ L0:
 
 	''' <summary>Pressure loss coefficient and permanent loss of the probes (types 2..9).</summary>
 	Public Sub BerechneZeta()
-		If vrgUseErrHandle Then On Error GoTo L0
+		If vrgUseErrHandle Then On Error GoTo errHandler
 		CalcZeta = 0
 		If CalcVersperrung >= 0.5 Then
 			CalcZetaError = Txt(1233)
@@ -152,7 +152,7 @@ L0:
 		If CalcDichte > 0 And CalcFlaeche > 0 Then v = Massenstrom(flowdataQausl) / (CalcDichte * CalcFlaeche)
 		CalcDruckverlust = CalcZeta * CalcDichte * v ^ 2 / 2 / 1000
 		Exit Sub
-L0:
+errHandler:
 		Select Case fngErrHandler(cnmMod, "BerechneZeta")
 			Case cngRepeatCommand : Err.Clear() : Resume
 			Case cngNextCommand : Resume Next
@@ -251,7 +251,7 @@ L0:
 	End Function
 
 	Public Sub BerechneDifferenzdruck()
-		If vrgUseErrHandle Then On Error GoTo L0
+		If vrgUseErrHandle Then On Error GoTo errHandler
 		Dim typ As Short = dpelementPrimaerelementTyp
 		Dim dpGroesst, Cb As Double
 		CalcdpQausl = 0 : CalcdpQmax = 0 : CalcdpQnorm = 0 : CalcdpQmin = 0
@@ -294,7 +294,7 @@ L0:
 			CalcZeta = 0
 		End If
 		Exit Sub
-L0:
+errHandler:
 		Select Case fngErrHandler(cnmMod, "BerechneDifferenzdruck")
 			Case cngRepeatCommand : Err.Clear() : Resume
 			Case cngNextCommand : Resume Next
@@ -313,7 +313,7 @@ L0:
 
 	''' <summary>Vortex shedding and natural frequencies of the probe (types 2..8) at the largest flow given.</summary>
 	Public Sub frequencycheck()
-		If vrgUseErrHandle Then On Error GoTo L0
+		If vrgUseErrHandle Then On Error GoTo errHandler
 		If dpelementPrimaerelementTyp < 2 Or dpelementPrimaerelementTyp > 8 Then Exit Sub
 		Dim b, I, m, L, EI, Q As Double
 		SondenQuerschnitt(b, I, m)
@@ -326,7 +326,7 @@ L0:
 		CalcEigenfrequenzGegenlager = 4.73 ^ 2 / (2 * Math.PI * L ^ 2) * Math.Sqrt(EI / m)
 		CalcResonanz = 0.8 * CalcEigenfrequenz <= CalcFrequenzWirbel
 		Exit Sub
-L0:
+errHandler:
 		Select Case fngErrHandler(cnmMod, "frequencycheck")
 			Case cngRepeatCommand : Err.Clear() : Resume
 			Case cngNextCommand : Resume Next
@@ -336,7 +336,7 @@ L0:
 
 	''' <summary>Counter bearing needed on resonance risk, a span beyond the type's, or bending stress over 100 MPa.</summary>
 	Public Sub Gegenlager()
-		If vrgUseErrHandle Then On Error GoTo L0
+		If vrgUseErrHandle Then On Error GoTo errHandler
 		If dpelementPrimaerelementTyp < 2 Or dpelementPrimaerelementTyp > 8 Then Exit Sub
 		Dim b, I, m, L, v, Q As Double
 		frequencycheck() ' the solver calls Gegenlager alone
@@ -350,7 +350,7 @@ L0:
 		CalcGegenlagerNotwendig = CalcResonanz Or CalcInnendurchmesser > SondeSpann(dpelementPrimaerelementTyp - 2) Or CalcBiegespannung > 100
 		GegenlagerAnzeigen()
 		Exit Sub
-L0:
+errHandler:
 		Select Case fngErrHandler(cnmMod, "Gegenlager")
 			Case cngRepeatCommand : Err.Clear() : Resume
 			Case cngNextCommand : Resume Next
@@ -370,7 +370,7 @@ L0:
 	''' <summary>Measuring range in flowdataQunit: Qmax by Δp = 0.35·p (gases) or velocity 60/10 m/s,
 	''' Qmin by Δp = 0.01 kPa or Re_D = 5000 (orifices, nozzles) / Re_b = 6000 (probes).</summary>
 	Public Sub BerechneLimits()
-		If vrgUseErrHandle Then On Error GoTo L0
+		If vrgUseErrHandle Then On Error GoTo errHandler
 		Dim qmMax, qmMin, qmRe, mu, Einheit As Double
 		Einheit = Massenstrom(1)
 		CalcQmaxGrenze = 0 : CalcQminGrenze = 0
@@ -391,7 +391,7 @@ L0:
 		CalcQmaxGrenze = qmMax / Einheit
 		CalcQminGrenze = qmMin / Einheit
 		Exit Sub
-L0:
+errHandler:
 		Select Case fngErrHandler(cnmMod, "BerechneLimits")
 			Case cngRepeatCommand : Err.Clear() : Resume
 			Case cngNextCommand : Resume Next

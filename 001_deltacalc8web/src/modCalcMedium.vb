@@ -81,7 +81,7 @@ Module modCalcMedium
 	Public Sub BerechneDichte()
 		Dim vrlGas As Boolean
 		Dim Tc, Z, Zn As Double
-		If vrgUseErrHandle Then On Error GoTo L0
+		If vrgUseErrHandle Then On Error GoTo errHandler
 
 		CalcDichteError = ""
 		CalcDichte = 0
@@ -131,7 +131,7 @@ Module modCalcMedium
 
 		On Error GoTo 0
 		Exit Sub
-L0:
+errHandler:
 		Select Case fngErrHandler(cnmMod, "BerechneDichte")
 			Case cngRepeatCommand : Err.Clear() : Resume
 			Case cngNextCommand : Resume Next : Err.Clear()
@@ -148,7 +148,7 @@ L0:
 	Public Sub BerechneViskositaet()
 		Dim m As Integer
 		Dim T_K As Double
-		If vrgUseErrHandle Then On Error GoTo L0
+		If vrgUseErrHandle Then On Error GoTo errHandler
 
 		If MediumOption1 And fnlListeOk() Then
 			m = MediumMedium
@@ -174,7 +174,7 @@ L0:
 
 		On Error GoTo 0
 		Exit Sub
-L0:
+errHandler:
 		Select Case fngErrHandler(cnmMod, "BerechneViskositaet")
 			Case cngRepeatCommand : Err.Clear() : Resume
 			Case cngNextCommand : Resume Next : Err.Clear()
@@ -189,7 +189,7 @@ L0:
 	''' CalcIsentropenkoeffizienterror.
 	''' </summary>
 	Public Sub BerechneIsentropenkoeffizient()
-		If vrgUseErrHandle Then On Error GoTo L0
+		If vrgUseErrHandle Then On Error GoTo errHandler
 
 		CalcIsentropenkoeffizienterror = ""
 		CalcIsentropenkoeffizient = 1
@@ -205,7 +205,7 @@ L0:
 
 		On Error GoTo 0
 		Exit Sub
-L0:
+errHandler:
 		Select Case fngErrHandler(cnmMod, "BerechneIsentropenkoeffizient")
 			Case cngRepeatCommand : Err.Clear() : Resume
 			Case cngNextCommand : Resume Next : Err.Clear()

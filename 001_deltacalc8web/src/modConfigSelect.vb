@@ -532,7 +532,7 @@ Err_Handler:
 		Dim vrlCounter As Short
 		Dim vrlString As String
 		Dim vrlText As String
-		Dim vrlMyObj As New TextBox
+		Dim vrlMyObj As TextBox
 		Dim vrlFound As Short
 		Dim vrlOptions As String
 		
@@ -540,8 +540,7 @@ Err_Handler:
 		
 		vrlString = ""
 		vrlOptions = cngNumericString
-		' The TextBox created above is replaced by the caller's control, so the edits below change
-		' that control.
+		' vrlMyObj is the caller's control, so the edits below change that control.
 		vrlMyObj = vrlMyObject
 		
 		'Initialise options for checking
@@ -635,7 +634,7 @@ Err_Handler:
 	''' </summary>
 	Private Function fnclFindMaxOfDecs(ByRef vrlDecs As Short, ByRef vrlString As String, ByRef vrlMyObject As Object) As String
 		
-		Dim vrlMyObj As New TextBox
+		Dim vrlMyObj As TextBox
 		Dim vrlPos As Short
 		Dim vrlTemp As Short
 		Dim vrlInFront As String
@@ -722,7 +721,7 @@ Err_Handler:
 		End If
 		
 		Dim vrlValue As Double
-		Dim vrlMyObj As New TextBox
+		Dim vrlMyObj As TextBox
 		
 		vrlMyObj = vrlMyObject
 		vrlValue = Val(vrlMyObj.Text)

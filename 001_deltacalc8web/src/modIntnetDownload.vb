@@ -112,23 +112,22 @@ Module modIntnetDownload
 	Public versionAutoCheck As Boolean = False
 	Public Function loadAutoCheckSettings() As Boolean
 		Dim vrlFile As String
-		Dim vrlUnused As Integer
+		Dim vrlFileHandle As Integer
 		Dim vrlResultStr As String
 		vrlFile = Application.StartupPath & "\" & appSettingsFile
-		vrlUnused = 0
 		vrlResultStr = ""
-		vrlUnused = FreeFile
+		vrlFileHandle = FreeFile
 		Try
 			'Open file
-			FileOpen(vrlUnused, vrlFile, OpenMode.Input)
-			vrlResultStr = LineInput(vrlUnused)
+			FileOpen(vrlFileHandle, vrlFile, OpenMode.Input)
+			vrlResultStr = LineInput(vrlFileHandle)
 			vrlResultStr = Mid(vrlResultStr, 2, Len(vrlResultStr) - 2)
 			loadAutoCheckSettings = CBool(vrlResultStr)
 		Catch ex As Exception
 			Debug.Print(ex.ToString())
 			loadAutoCheckSettings = False
 		Finally
-			FileClose(vrlUnused)
+			FileClose(vrlFileHandle)
 		End Try
 	End Function
 	
@@ -140,18 +139,17 @@ Module modIntnetDownload
 
 	Public Sub saveAutoCheckSettings()
 		Dim vrlFile As String
-		Dim vrlUnused As Integer
+		Dim vrlFileHandle As Integer
 		vrlFile = Application.StartupPath & "\" & appSettingsFile
-		vrlUnused = 0
-		vrlUnused = FreeFile
+		vrlFileHandle = FreeFile
 		Try
 			'Open file
-			FileOpen(vrlUnused, vrlFile, OpenMode.Output)
-			WriteLine(vrlUnused, versionAutoCheck)
+			FileOpen(vrlFileHandle, vrlFile, OpenMode.Output)
+			WriteLine(vrlFileHandle, versionAutoCheck)
 		Catch ex As Exception
 			Debug.Print(ex.ToString())
 		Finally
-			FileClose(vrlUnused)
+			FileClose(vrlFileHandle)
 		End Try
 	End Sub
 	
@@ -163,12 +161,12 @@ Module modIntnetDownload
 	Public Function fncGInternetGetFile(ByRef vrlURLFileName As String, ByRef vrlSaveToFile As String, Optional ByRef vrlOverwriteExisting As Boolean = False) As Boolean
 		Dim RetVal As Integer
 		Dim sAgent As String
-		Dim vrlUnused As Integer
+		Dim vrlInetHandle As Integer
 		
 		If vrgUseErrHandle Then On Error GoTo ErrorHandler
 		sAgent = ""
 		RetVal = 1
-		vrlUnused = InternetOpen(sAgent, RetVal, vbNullString, vbNullString, 0)
+		vrlInetHandle = InternetOpen(sAgent, RetVal, vbNullString, vbNullString, 0)
 		
 		If vrlOverwriteExisting = True Then
 			If Len(Dir(vrlSaveToFile, FileAttribute.Normal)) Then
@@ -189,7 +187,7 @@ Module modIntnetDownload
 				fncGInternetGetFile = False
 			End If
 		End If
-		InternetCloseHandle(vrlUnused)
+		InternetCloseHandle(vrlInetHandle)
 		
 		On Error GoTo 0
 		Exit Function
@@ -217,7 +215,7 @@ ErrorHandler:
 	'*
 	'*******************************************************************************
 	Public Function fncgCheckForVersion() As Boolean
-		Dim vrlUnused As Short
+		Dim vrlFileHandle As Short
 		Dim vrlpos As Short
 		'---------------Up to date version text-------------------------------
 		Dim vrlURLFileNameVersion As String
@@ -236,16 +234,16 @@ ErrorHandler:
 			vrgNewVersionString = ""
 			vrgNewVersionLocation = ""
 			
-			vrlUnused = FreeFile
+			vrlFileHandle = FreeFile
 			On Error Resume Next
-			FileOpen(vrlUnused, My.Application.Info.DirectoryPath & "\versinfo.txt", OpenMode.Input)
+			FileOpen(vrlFileHandle, My.Application.Info.DirectoryPath & "\versinfo.txt", OpenMode.Input)
 			If Err.Number = 0 Then
-				vrgNewVersionString = LineInput(vrlUnused)
-				vrgNewVersionLocationString = LineInput(vrlUnused)
+				vrgNewVersionString = LineInput(vrlFileHandle)
+				vrgNewVersionLocationString = LineInput(vrlFileHandle)
 			Else
 			End If
 			On Error GoTo 0
-			FileClose(vrlUnused)
+			FileClose(vrlFileHandle)
 			
 			
 			If vrgNewVersionString <> "" And vrgNewVersionLocationString <> "" Then

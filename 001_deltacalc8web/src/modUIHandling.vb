@@ -163,11 +163,8 @@ fngErrHandle:
     ''' <param name="mnuMainMenu">current instance of the main menu</param>
     Public Sub LoadMenuRestrings(ByRef mnuMainMenu As System.Windows.Forms.MenuStrip)
         Dim mnuItem As System.Windows.Forms.ToolStripMenuItem
-        Dim intCounter As Integer
 
         If vrgUseErrHandle Then On Error GoTo fngErrHandle
-
-        intCounter = 0
 
         For Each mnuItem In mnuMainMenu.Items
             ' For Each converts every top-level item to ToolStripMenuItem, so any other item type
