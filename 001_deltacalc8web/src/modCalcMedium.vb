@@ -107,8 +107,7 @@ Module modCalcMedium
 				CalcDichte = MediumNormdichte1 * (flowdataDruck / CalcNormDichtePressUsed) * ((CalcNormDichteTempUsed + cnmT0) / (flowdataTemperature + cnmT0)) / MediumKompressibilitaet
 			ElseIf MediumOption3 Then
 				' Z and Zn by the correlation with acentric factor 0. Critical temperature in °C; the
-				' critical pressure is read in kPa abs (not bar as shared/calc.md has it), because the main
-				' window labels Text4 with "kPa" (label99), so that is what the user enters.
+				' critical pressure in kPa abs, as the main window labels Text4 ("kPa", label99).
 				Tc = MediumKritischeTemperatur + cnmT0
 				Z = fnlRealgasfaktor(flowdataDruck, flowdataTemperature + cnmT0, Tc, MediumKritischerDruck / 100, 0)
 				Zn = fnlRealgasfaktor(CalcNormDichtePressUsed, CalcNormDichteTempUsed + cnmT0, Tc, MediumKritischerDruck / 100, 0)
