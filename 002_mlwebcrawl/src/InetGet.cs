@@ -36,8 +36,7 @@ namespace mlwebcrawl{
 					this.lastURL = getURL;
 				    theHttpRequest = System.Net.WebRequest.Create(getURL);
     				// Disposing the reader and the response frees the connection, also when reading fails;
-    				// under Mono an open response holds one of the two per server, so the third lookup of
-    				// doDetermine waited for the timeout.
+    				// under Mono an open response holds one of the two connections per server.
     				using(theHttpResponse = theHttpRequest.GetResponse())
     				using(inStream = new System.IO.StreamReader(theHttpResponse.GetResponseStream())){
     					lastRetrieved = inStream.ReadToEnd();
