@@ -63,8 +63,8 @@ Partial Public Class frmMain
 
 perr:
         ' The handler's answer picks the recovery. cngRepeatCommand runs the failing statement again,
-        ' cngNextCommand carries on with the statement after it, and cngExitProc leaves the sub. Any other value falls through to
-        ' the end of the sub without resuming.
+        ' cngNextCommand carries on with the statement after it, and cngExitProc leaves the sub. Any
+        ' other value falls through to the end of the sub without resuming.
         Select Case fngErrHandler(cnmMod, "subgInitControls")
             Case cngRepeatCommand
                 Err.Clear()

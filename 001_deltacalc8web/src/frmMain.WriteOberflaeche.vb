@@ -251,8 +251,8 @@ Partial Public Class frmMain
         Exit Sub
 
 Err_:
-        ' cngNextCommand continues with the statement after the failing one and cngExitProc leaves the routine;
-        ' other results fall through to End Sub.
+        ' cngNextCommand continues with the statement after the failing one and cngExitProc leaves
+        ' the routine; other results fall through to End Sub.
         Select Case fngErrHandler(cnmMod, "WriteOberflaeche")
             Case cngRepeatCommand
                 Resume
